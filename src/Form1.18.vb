@@ -23,7 +23,7 @@ Partial Public Class Form1
     ''' followed by its own rx read before the next write, and reordering the pairs would put one
     ''' setting's value into another's control.
     ''' </summary>
-    Private Sub Button113_Click(sender As Object, e As EventArgs)
+    Private Sub Button113_Click(sender As Object, e As EventArgs) Handles Button113.Click, Button117.Click
         Dim factor, m, t, t2, temp1 As Integer
         Dim t1, t3, t4, t5, t6, x9 As Byte
         ' unit is Decimal, so the tenths survive the division by 10. The Integer variables (t, m,

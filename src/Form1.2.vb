@@ -62,6 +62,10 @@ Partial Public Class Form1
         System.Threading.Thread.Sleep(time)
 
     End Sub
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ComboBox1.Items.AddRange(IO.Ports.SerialPort.GetPortNames())
+    End Sub
+
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' On any error the rest of the writes are skipped and only a message is shown. Values
         ' already written stay, and the close is not cancelled.

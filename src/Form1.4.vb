@@ -968,7 +968,7 @@ Partial Public Class Form1
 
         ' Drops the trailing byte 26. The loop only exits after reading a byte, so rx holds at
         ' least that byte here and is never empty. Example: bytes "O", "K", 26 give rx = "OK".
-        rx = Left(rx, Len(rx) - 1)
+        rx = Microsoft.VisualBasic.Left(rx, Len(rx) - 1)
         TS3.Text = rx
         Exit Sub
 

@@ -23,6 +23,19 @@ Partial Public Class Form1
     ''' Captured once, when the form is constructed.
     ''' </summary>
     Dim firstpush As DateTime = Now
+    Public strData As String
+    Public Customlan As Integer
+    Public portcomname As String
+    Public enable_tcrit As Integer
+    Public pumpflag As Integer
+    Public str_time As String
+    Public lc As Integer
+    ''' <summary>
+    ''' Calibration stopwatch in seconds, counted in tenths; Decimal keeps each 0.1 exact.
+    ''' </summary>
+    Public czasek As Decimal
+    Public state_timer4 As Integer
+    Public m_seconds As Integer
 
     Public Sub New()
         InitializeComponent()
