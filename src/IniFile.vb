@@ -15,43 +15,45 @@ Public Class IniFile
     End Function
 
     ''' <summary>
-    ''' Index of the key's line in the section, or -(line after the section's last line) - 1 when the
-    ''' section holds no such key, or Integer.MinValue when there is no such section.
+    ''' The line of key in section, or -1; after is the line that follows the section's last entry,
+    ''' or -1 when the file has no such section.
     ''' </summary>
-    Private Function Find(ByVal lines As List(Of String), ByVal section As String, ByVal key As String) As Integer
+    Private Function Find(ByVal lines As List(Of String), ByVal section As String, ByVal key As String, ByRef after As Integer) As Integer
         Dim inSection As Boolean = False
-        Dim sectionEnd As Integer = Integer.MinValue
+        after = -1
         For i As Integer = 0 To lines.Count - 1
             Dim line As String = lines(i).Trim()
             If line.StartsWith("[") AndAlso line.EndsWith("]") Then
                 inSection = String.Equals(line.Substring(1, line.Length - 2).Trim(), section, StringComparison.OrdinalIgnoreCase)
-                If inSection Then sectionEnd = -(i + 1) - 1
-            ElseIf inSection Then
+                If inSection Then after = i + 1
+            ElseIf inSection AndAlso line <> "" Then
+                after = i + 1
                 Dim eq As Integer = line.IndexOf("="c)
                 If eq > 0 AndAlso String.Equals(line.Substring(0, eq).Trim(), key, StringComparison.OrdinalIgnoreCase) Then Return i
-                If line <> "" Then sectionEnd = -(i + 1) - 1
             End If
         Next
-        Return sectionEnd
+        Return -1
     End Function
 
     Public Function GetString(ByVal section As String, ByVal key As String, ByVal [default] As String) As String
+        Dim after As Integer
         Dim lines As List(Of String) = ReadLines()
-        Dim i As Integer = Find(lines, section, key)
+        Dim i As Integer = Find(lines, section, key, after)
         If i < 0 Then Return [default]
         Return lines(i).Substring(lines(i).IndexOf("="c) + 1).Trim()
     End Function
 
     Public Sub WriteString(ByVal section As String, ByVal key As String, ByVal value As String)
+        Dim after As Integer
         Dim lines As List(Of String) = ReadLines()
-        Dim i As Integer = Find(lines, section, key)
+        Dim i As Integer = Find(lines, section, key, after)
         If i >= 0 Then
             lines(i) = key & "=" & value
-        ElseIf i = Integer.MinValue Then
+        ElseIf after >= 0 Then
+            lines.Insert(after, key & "=" & value)
+        Else
             lines.Add("[" & section & "]")
             lines.Add(key & "=" & value)
-        Else
-            lines.Insert(-i - 1, key & "=" & value)
         End If
         IO.File.WriteAllLines(path, lines)
     End Sub

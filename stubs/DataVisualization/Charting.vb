@@ -1,7 +1,7 @@
 ' Stand-in for the chart control of System.Windows.Forms.DataVisualization. Mono's own copy leaves
 ' most of it unimplemented (BeginInit, EndInit and the axis label collections throw), so the form
 ' could not be built with it. This holds only the members the program uses: it keeps the chart
-' areas, axes and series as set, and paints each series as a plain line or bars over its area.
+' areas, axes and series as set, and paints each series as a plain line over its area.
 Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Enum AxisEnabled
@@ -12,32 +12,17 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     Public Enum ChartDashStyle
         NotSet
         Dash
-        DashDot
-        DashDotDot
         Dot
-        Solid
     End Enum
     Public Enum ChartImageWrapMode
         Tile
         TileFlipX
-        TileFlipXY
-        TileFlipY
-        Unscaled
-        Scaled
     End Enum
     Public Enum Docking
         Top
-        Right
-        Bottom
-        Left
     End Enum
     Public Enum GradientStyle
         None
-        LeftRight
-        TopBottom
-        Center
-        DiagonalLeft
-        DiagonalRight
         HorizontalCenter
         VerticalCenter
     End Enum
@@ -47,36 +32,15 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Enum
     Public Enum LightStyle
         None
-        Simplistic
         Realistic
     End Enum
     Public Enum MarkerStyle
         None
-        Square
         Circle
-        Diamond
-        Triangle
-        Cross
-        Star4
-        Star5
-        Star6
-        Star10
     End Enum
     Public Enum SeriesChartType
-        Point
-        FastPoint
-        Bubble
         Line
-        Spline
-        StepLine
         FastLine
-        Bar
-        StackedBar
-        StackedBar100
-        Column
-        StackedColumn
-        StackedColumn100
-        Area
         SplineArea
     End Enum
 
@@ -99,8 +63,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Class CustomLabel
         Public Property Text As String
-        Public Property FromPosition As Double
-        Public Property ToPosition As Double
     End Class
 
     Public Class LabelStyle
@@ -112,7 +74,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Property Enabled As Boolean = True
         Public Property Interval As Double
         Public Property LineColor As Color = Color.Black
-        Public Property LineDashStyle As ChartDashStyle = ChartDashStyle.Solid
+        Public Property LineDashStyle As ChartDashStyle
     End Class
 
     Public Class TickMark
@@ -177,7 +139,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Inherits ChartNamedElement
         Public ReadOnly Property Points As New DataPointCollection
         Public Property ChartArea As String
-        Public Property ChartType As SeriesChartType = SeriesChartType.Column
+        Public Property ChartType As SeriesChartType
         Public Property Color As Color = Color.SteelBlue
         Public Property BorderWidth As Integer = 1
         Public Property BorderColor As Color
@@ -234,8 +196,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Invalidate()
         End Sub
 
-        ''' <summary>Draws each series over the bounds of its axes: lines for line and spline
-        ''' types, bars for the others.</summary>
+        ''' <summary>Draws each series as a line over the bounds of its axes.</summary>
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim r As Rectangle = ClientRectangle
@@ -265,14 +226,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 Next
                 Dim c As Color = If(s.Color.A = 0, Color.SteelBlue, s.Color)
                 Using pen As New Pen(c, Math.Max(1, s.BorderWidth))
-                    Select Case s.ChartType
-                        Case SeriesChartType.Column, SeriesChartType.StackedColumn, SeriesChartType.Bar
-                            For Each p As PointF In pts
-                                e.Graphics.DrawLine(pen, p.X, p.Y, p.X, r.Bottom)
-                            Next
-                        Case Else
-                            If pts.Length > 1 Then e.Graphics.DrawLines(pen, pts)
-                    End Select
+                    If pts.Length > 1 Then e.Graphics.DrawLines(pen, pts)
                 End Using
             Next
         End Sub
