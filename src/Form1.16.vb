@@ -271,7 +271,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
 
         ' On the first tick after a reset, m_seconds is zeroed before counting starts.
         If state_timer4 = 0 Then
@@ -293,11 +293,16 @@ Partial Public Class Form1
         ' one-based number.
         write("#2" & vbCr & 1676 & vbCr & ComboBox13.SelectedIndex & vbCr)
         write("#108" & vbCr)
+        ' The stopwatch starts from zero; Button38 stops it.
+        czasek = 0
+        state_timer4 = 0
+        Timer4.Start()
     End Sub
 
     Private Sub Button38_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim pompka As String
 
+        Timer4.Stop()
         If ComboBox14.SelectedIndex = 0 Then
             ' The flow rate is the reference volume divided by the measured time. Example: 600 /
             ' 12.0 gives 50.

@@ -13,6 +13,8 @@ Partial Public Class Form1
 
     Private Sub Button38_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
         Dim a, b As String
+        ' Button38_Click_1 stops the stopwatch and computes Label211 before it is sent.
+        Button38_Click_1(sender, e)
         a = Label211.Text
         ' The label text converts implicitly to Double and the quotient back to String, e.g.
         ' "1200" gives "50"; non-numeric text throws.
