@@ -410,6 +410,54 @@ Partial Public Class Form1
 
     End Sub
 
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
+        If SerialPort1.IsOpen Then
+            ' Each setting goes back to the address Button113 reads it from: check boxes as 1 or 0,
+            ' times as minutes after midnight.
+            write("#2" & vbCr & "576" & vbCr & IIf(CheckBox52.Checked, 1, 0) & vbCr)
+            write("#2" & vbCr & "544" & vbCr & IIf(CheckBox49.Checked, 1, 0) & vbCr)
+            write("#2" & vbCr & "128" & vbCr & NumericUpDown25.Value & vbCr)
+            write("#2" & vbCr & "138" & vbCr & IIf(CheckBox44.Checked, 1, 0) & vbCr)
+            write("#2" & vbCr & "500" & vbCr & IIf(CheckBox1.Checked, 1, 0) & vbCr)
+            write("#2" & vbCr & "136" & vbCr & IIf(CheckBox42.Checked, 1, 0) & vbCr)
+            write("#2" & vbCr & "570" & vbCr & ComboBox32.SelectedIndex & vbCr)
+            write("#2" & vbCr & "572" & vbCr & 60 * DateTimePicker11.Value.Hour + DateTimePicker11.Value.Minute & vbCr)
+            write("#2" & vbCr & "574" & vbCr & 60 * DateTimePicker29.Value.Hour + DateTimePicker29.Value.Minute & vbCr)
+            write("#2" & vbCr & "1700" & vbCr & 60 * DateTimePicker35.Value.Hour + DateTimePicker35.Value.Minute & vbCr)
+            write("#2" & vbCr & "1702" & vbCr & 60 * DateTimePicker34.Value.Hour + DateTimePicker34.Value.Minute & vbCr)
+        Else
+            MsgBox("Reconnect with doser firstly!")
+        End If
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
+
+    End Sub
+
+    Private Sub CheckBox42_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox42.CheckedChanged
+
+    End Sub
+
+    Private Sub CheckBox43_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox43.CheckedChanged
+
+    End Sub
+
+    Private Sub CheckBox44_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox44.CheckedChanged
+
+    End Sub
+
+    Private Sub NumericUpDown25_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown25.ValueChanged
+
+    End Sub
+
+    Private Sub Label32_Click(sender As Object, e As EventArgs) Handles Label32.Click
+
+    End Sub
+
+    Private Sub Label85_Click(sender As Object, e As EventArgs) Handles Label85.Click
+
+    End Sub
+
 
     Private Sub Button42_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
         Dim amount_sec As String

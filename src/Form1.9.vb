@@ -233,7 +233,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub ComboBox7_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBox7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox7.SelectedIndexChanged
 
     End Sub
 
