@@ -271,7 +271,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
 
         ' On the first tick after a reset, m_seconds is zeroed before counting starts.
         If state_timer4 = 0 Then
@@ -293,11 +293,16 @@ Partial Public Class Form1
         ' one-based number.
         write("#2" & vbCr & 1676 & vbCr & ComboBox13.SelectedIndex & vbCr)
         write("#108" & vbCr)
+        ' The stopwatch starts from zero; Button38 stops it.
+        czasek = 0
+        state_timer4 = 0
+        Timer4.Start()
     End Sub
 
     Private Sub Button38_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim pompka As String
 
+        Timer4.Stop()
         If ComboBox14.SelectedIndex = 0 Then
             ' The flow rate is the reference volume divided by the measured time. Example: 600 /
             ' 12.0 gives 50.
@@ -402,6 +407,54 @@ Partial Public Class Form1
                 write("#2" & vbCr & "134" & vbCr & 1000 & vbCr)
                 write("#2" & vbCr & "132" & vbCr & 1 & vbCr)
         End Select
+
+    End Sub
+
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
+        If SerialPort1.IsOpen Then
+            ' Each setting goes back to the address Button113 reads it from: check boxes as 1 or 0,
+            ' times as minutes after midnight.
+            write("#2" & vbCr & "576" & vbCr & IIf(CheckBox52.Checked, 1, 0) & vbCr)
+            write("#2" & vbCr & "544" & vbCr & IIf(CheckBox49.Checked, 1, 0) & vbCr)
+            write("#2" & vbCr & "128" & vbCr & NumericUpDown25.Value & vbCr)
+            write("#2" & vbCr & "138" & vbCr & IIf(CheckBox44.Checked, 1, 0) & vbCr)
+            write("#2" & vbCr & "500" & vbCr & IIf(CheckBox1.Checked, 1, 0) & vbCr)
+            write("#2" & vbCr & "136" & vbCr & IIf(CheckBox42.Checked, 1, 0) & vbCr)
+            write("#2" & vbCr & "570" & vbCr & ComboBox32.SelectedIndex & vbCr)
+            write("#2" & vbCr & "572" & vbCr & 60 * DateTimePicker11.Value.Hour + DateTimePicker11.Value.Minute & vbCr)
+            write("#2" & vbCr & "574" & vbCr & 60 * DateTimePicker29.Value.Hour + DateTimePicker29.Value.Minute & vbCr)
+            write("#2" & vbCr & "1700" & vbCr & 60 * DateTimePicker35.Value.Hour + DateTimePicker35.Value.Minute & vbCr)
+            write("#2" & vbCr & "1702" & vbCr & 60 * DateTimePicker34.Value.Hour + DateTimePicker34.Value.Minute & vbCr)
+        Else
+            MsgBox("Reconnect with doser firstly!")
+        End If
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
+
+    End Sub
+
+    Private Sub CheckBox42_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox42.CheckedChanged
+
+    End Sub
+
+    Private Sub CheckBox43_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox43.CheckedChanged
+
+    End Sub
+
+    Private Sub CheckBox44_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox44.CheckedChanged
+
+    End Sub
+
+    Private Sub NumericUpDown25_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown25.ValueChanged
+
+    End Sub
+
+    Private Sub Label32_Click(sender As Object, e As EventArgs) Handles Label32.Click
+
+    End Sub
+
+    Private Sub Label85_Click(sender As Object, e As EventArgs) Handles Label85.Click
 
     End Sub
 
