@@ -64,6 +64,67 @@ Partial Public Class Form1
     End Sub
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ComboBox1.Items.AddRange(IO.Ports.SerialPort.GetPortNames())
+
+        ' 0 keeps the designer's English captions; 1 is Polish and 2 French, the order of
+        ' Language1 and Language2 in polish.ini and french.ini. The captions and lists change
+        ' before ComboBox44 is selected, since polish() and french() rebuild its items, and before
+        ' the liquid names, which replace the pump captions of Label311 to Label315 as in Button113.
+        Dim settings2 As New IniFile(My.Application.Info.DirectoryPath + "\language.ini")
+        Dim language As Integer = Val(settings2.GetString("Settings", "language", "0"))
+        If language = 1 Then
+            polish()
+        ElseIf language = 2 Then
+            french()
+        End If
+        ComboBox44.SelectedIndex = language
+
+        ' The settings come back from the file FormClosing chose when it saved them.
+        Dim settings As IniFile
+        If NumericUpDown42.Value = 0 Then
+            settings = New IniFile(My.Application.Info.DirectoryPath + "\MIREREX.ini")
+        Else
+            settings = New IniFile(My.Application.Info.DirectoryPath + "\MIREREX2.ini")
+        End If
+        portcomname = settings.GetString("Settings", "Comportname", "")
+        If ComboBox1.Items.Contains(portcomname) Then
+            ComboBox1.SelectedItem = portcomname
+        End If
+        enable_tcrit = Val(settings.GetString("Settings", "Enable_tcrit", "0"))
+        ' Each name goes to the labels Button113 gives it; a missing key keeps the designer's name.
+        Label159.Text = settings.GetString("Settings", "liquid1", Label159.Text)
+        Label247.Text = Label159.Text
+        Label311.Text = Label159.Text
+        Label288.Text = Label159.Text
+        Label160.Text = settings.GetString("Settings", "liquid2", Label160.Text)
+        Label312.Text = Label160.Text
+        Label246.Text = Label160.Text
+        Label291.Text = Label160.Text
+        Label161.Text = settings.GetString("Settings", "liquid3", Label161.Text)
+        Label313.Text = Label161.Text
+        Label245.Text = Label161.Text
+        Label287.Text = Label161.Text
+        Label162.Text = settings.GetString("Settings", "liquid4", Label162.Text)
+        Label314.Text = Label162.Text
+        Label244.Text = Label162.Text
+        Label289.Text = Label162.Text
+        Label163.Text = settings.GetString("Settings", "liquid5", Label163.Text)
+        Label315.Text = Label163.Text
+        Label243.Text = Label163.Text
+        Label290.Text = Label163.Text
+        Label370.Text = settings.GetString("Settings", "liquid6", Label370.Text)
+        Label352.Text = Label370.Text
+        Label380.Text = Label370.Text
+        Label377.Text = Label370.Text
+        Label369.Text = settings.GetString("Settings", "liquid7", Label369.Text)
+        Label347.Text = Label369.Text
+        Label379.Text = Label369.Text
+        Label375.Text = Label369.Text
+
+        ' The light schedule starts with the 40 placeholder rows Button75 builds for ListBox3.
+        For page As Byte = 1 To 40
+            Dim temp_line As String = Format(page, "00") & "   00:00   23:59   " & Format(100, "000") & "   " & Format(100, "000") & "   " & Format(100, "000") & "   " & Format(100, "000") & "   " & Format(100, "000") & "   " & Format(100, "000") & "   " & Format(100, "000") & "   " & Format(100, "000")
+            ListBox1.Items.Add(temp_line)
+        Next
     End Sub
 
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -135,12 +196,82 @@ ErrorHandle:
     End Sub
     Public Sub scrolldown()
         On Error GoTo ErrorHandle
-        ' This moves the caret after the last character. With an empty log, the length is 0 and
-        ' the caret stays at the start.
+        ' This moves the caret after the last character and scrolls it into view. With an empty
+        ' log, the length is 0 and the caret stays at the start.
         RTB1.SelectionStart = RTB1.Text.Length
+        RTB1.ScrollToCaret()
         Exit Sub
 ErrorHandle:
         MsgBox(Err.Description)
         Err.Clear()
+    End Sub
+
+    Private Sub RTB1_TextChanged(sender As Object, e As EventArgs) Handles RTB1.TextChanged
+        scrolldown()
+    End Sub
+
+    Private Sub MenuStrip1_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles MenuStrip1.ItemClicked
+
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
+        MsgBox(My.Application.Info.ProductName & " " & My.Application.Info.Version.ToString, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub PołożeniePlikuiniToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PołożeniePlikuiniToolStripMenuItem.Click
+        MsgBox(My.Application.Info.DirectoryPath, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub TechnicalSupportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TechnicalSupportToolStripMenuItem.Click
+        GroupBox35.Visible = True
+        GroupBox35.BringToFront()
+    End Sub
+
+    Private Sub Label407_Click(sender As Object, e As EventArgs) Handles Label407.Click
+
+    End Sub
+
+    Private Sub CheckBox136_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox136.CheckedChanged
+
+    End Sub
+
+    Private Sub CheckBox137_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox137.CheckedChanged
+
+    End Sub
+
+    Private Sub ComboBox47_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox47.SelectedIndexChanged
+
+    End Sub
+
+    Private Sub NumericUpDown61_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown61.ValueChanged
+
+    End Sub
+
+    Private Sub NumericUpDown62_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown62.ValueChanged
+
+    End Sub
+
+    Private Sub NumericUpDown68_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown68.ValueChanged
+
+    End Sub
+
+    Private Sub Button164_Click(sender As Object, e As EventArgs) Handles Button164.Click
+
+    End Sub
+
+    Private Sub Button169_Click(sender As Object, e As EventArgs) Handles Button169.Click
+
+    End Sub
+
+    Private Sub Button170_Click(sender As Object, e As EventArgs) Handles Button170.Click
+
+    End Sub
+
+    Private Sub Button207_Click(sender As Object, e As EventArgs) Handles Button207.Click
+
     End Sub
 End Class

@@ -203,26 +203,26 @@ Partial Public Class Form1
         GroupBox39.Text = Ra_1
         Ra_1 = La_1.GetString("Language", "Choosepump", "no data")
         ComboBox40.Text = Ra_1
-        ' Calling RemoveAt(0) five times clears exactly five designer entries. The French ones are
-        ' then appended in the same order, so index 0 is still pump 1 and any code reading
+        ' Calling RemoveAt(0) five times clears the first five designer entries. The French ones are
+        ' then inserted at indexes 0 to 4, so index 0 is still pump 1 and any code reading
         ' SelectedIndex sees the same numbering. A list with fewer than five entries throws
         ' ArgumentOutOfRangeException here, and every caption after this point stays untranslated.
-        ' A list with more keeps its extra entries ahead of the new ones, shifting every index.
+        ' A list with more keeps its extra entries after the new ones, at their own indexes.
         ComboBox42.Items.RemoveAt(0)
         ComboBox42.Items.RemoveAt(0)
         ComboBox42.Items.RemoveAt(0)
         ComboBox42.Items.RemoveAt(0)
         ComboBox42.Items.RemoveAt(0)
         Ra_1 = La_1.GetString("Language", "Pump1", "no data")
-        ComboBox42.Items.Add(Ra_1)
+        ComboBox42.Items.Insert(0, Ra_1)
         Ra_1 = La_1.GetString("Language", "Pump2", "no data")
-        ComboBox42.Items.Add(Ra_1)
+        ComboBox42.Items.Insert(1, Ra_1)
         Ra_1 = La_1.GetString("Language", "Pump3", "no data")
-        ComboBox42.Items.Add(Ra_1)
+        ComboBox42.Items.Insert(2, Ra_1)
         Ra_1 = La_1.GetString("Language", "Pump4", "no data")
-        ComboBox42.Items.Add(Ra_1)
+        ComboBox42.Items.Insert(3, Ra_1)
         Ra_1 = La_1.GetString("Language", "Pump5", "no data")
-        ComboBox42.Items.Add(Ra_1)
+        ComboBox42.Items.Insert(4, Ra_1)
         ' Same five-for-five swap as above. The "Choosepump" prompt text was set before the items
         ' were replaced.
         ComboBox40.Items.RemoveAt(0)
@@ -231,15 +231,15 @@ Partial Public Class Form1
         ComboBox40.Items.RemoveAt(0)
         ComboBox40.Items.RemoveAt(0)
         Ra_1 = La_1.GetString("Language", "Pump1", "no data")
-        ComboBox40.Items.Add(Ra_1)
+        ComboBox40.Items.Insert(0, Ra_1)
         Ra_1 = La_1.GetString("Language", "Pump2", "no data")
-        ComboBox40.Items.Add(Ra_1)
+        ComboBox40.Items.Insert(1, Ra_1)
         Ra_1 = La_1.GetString("Language", "Pump3", "no data")
-        ComboBox40.Items.Add(Ra_1)
+        ComboBox40.Items.Insert(2, Ra_1)
         Ra_1 = La_1.GetString("Language", "Pump4", "no data")
-        ComboBox40.Items.Add(Ra_1)
+        ComboBox40.Items.Insert(3, Ra_1)
         Ra_1 = La_1.GetString("Language", "Pump5", "no data")
-        ComboBox40.Items.Add(Ra_1)
+        ComboBox40.Items.Insert(4, Ra_1)
         ' Each of ComboBox33 to ComboBox37 gets two entries: index 0 is On, index 1 is Off.
         ' Exactly two designer entries are expected in each.
         ComboBox33.Items.RemoveAt(0)
@@ -350,15 +350,15 @@ Partial Public Class Form1
         ComboBox39.Items.RemoveAt(0)
         ComboBox39.Items.RemoveAt(0)
         Ra_1 = La_1.GetString("Language", "Pump1", "no data")
-        ComboBox39.Items.Add(Ra_1)
+        ComboBox39.Items.Insert(0, Ra_1)
         Ra_1 = La_1.GetString("Language", "Pump2", "no data")
-        ComboBox39.Items.Add(Ra_1)
+        ComboBox39.Items.Insert(1, Ra_1)
         Ra_1 = La_1.GetString("Language", "Pump3", "no data")
-        ComboBox39.Items.Add(Ra_1)
+        ComboBox39.Items.Insert(2, Ra_1)
         Ra_1 = La_1.GetString("Language", "Pump4", "no data")
-        ComboBox39.Items.Add(Ra_1)
+        ComboBox39.Items.Insert(3, Ra_1)
         Ra_1 = La_1.GetString("Language", "Pump5", "no data")
-        ComboBox39.Items.Add(Ra_1)
+        ComboBox39.Items.Insert(4, Ra_1)
         Ra_1 = La_1.GetString("Language", "Choosepump", "no data")
         ComboBox13.Text = Ra_1
         ComboBox13.Items.RemoveAt(0)
@@ -367,15 +367,15 @@ Partial Public Class Form1
         ComboBox13.Items.RemoveAt(0)
         ComboBox13.Items.RemoveAt(0)
         Ra_1 = La_1.GetString("Language", "Pump1", "no data")
-        ComboBox13.Items.Add(Ra_1)
+        ComboBox13.Items.Insert(0, Ra_1)
         Ra_1 = La_1.GetString("Language", "Pump2", "no data")
-        ComboBox13.Items.Add(Ra_1)
+        ComboBox13.Items.Insert(1, Ra_1)
         Ra_1 = La_1.GetString("Language", "Pump3", "no data")
-        ComboBox13.Items.Add(Ra_1)
+        ComboBox13.Items.Insert(2, Ra_1)
         Ra_1 = La_1.GetString("Language", "Pump4", "no data")
-        ComboBox13.Items.Add(Ra_1)
+        ComboBox13.Items.Insert(3, Ra_1)
         Ra_1 = La_1.GetString("Language", "Pump5", "no data")
-        ComboBox13.Items.Add(Ra_1)
+        ComboBox13.Items.Insert(4, Ra_1)
         Ra_1 = La_1.GetString("Language", "Amount", "no data")
         Label84.Text = Ra_1
         Ra_1 = La_1.GetString("Language", "Calibrationlevel", "no data")

@@ -279,23 +279,23 @@ Partial Public Class Form1
         ComboBox40.Text = readedValue
 
         ' Removes the first five items, since each RemoveAt(0) shifts the rest down. The list must
-        ' hold at least five items or RemoveAt throws. The Adds then append, so Pump1 to Pump5
-        ' land at indexes 0 to 4 only when the list held exactly five items.
+        ' hold at least five items or RemoveAt throws. The Inserts then put Pump1 to Pump5 back at
+        ' indexes 0 to 4, ahead of any further items.
         ComboBox42.Items.RemoveAt(0)
         ComboBox42.Items.RemoveAt(0)
         ComboBox42.Items.RemoveAt(0)
         ComboBox42.Items.RemoveAt(0)
         ComboBox42.Items.RemoveAt(0)
         readedValue = PolishFile.GetString("Language", "Pump1", "no data")
-        ComboBox42.Items.Add(readedValue)
+        ComboBox42.Items.Insert(0, readedValue)
         readedValue = PolishFile.GetString("Language", "Pump2", "no data")
-        ComboBox42.Items.Add(readedValue)
+        ComboBox42.Items.Insert(1, readedValue)
         readedValue = PolishFile.GetString("Language", "Pump3", "no data")
-        ComboBox42.Items.Add(readedValue)
+        ComboBox42.Items.Insert(2, readedValue)
         readedValue = PolishFile.GetString("Language", "Pump4", "no data")
-        ComboBox42.Items.Add(readedValue)
+        ComboBox42.Items.Insert(3, readedValue)
         readedValue = PolishFile.GetString("Language", "Pump5", "no data")
-        ComboBox42.Items.Add(readedValue)
+        ComboBox42.Items.Insert(4, readedValue)
 
         ' Same replacement as ComboBox42. Pump1 to Pump5 end up at indexes 0 to 4.
         ComboBox40.Items.RemoveAt(0)
@@ -304,15 +304,15 @@ Partial Public Class Form1
         ComboBox40.Items.RemoveAt(0)
         ComboBox40.Items.RemoveAt(0)
         readedValue = PolishFile.GetString("Language", "Pump1", "no data")
-        ComboBox40.Items.Add(readedValue)
+        ComboBox40.Items.Insert(0, readedValue)
         readedValue = PolishFile.GetString("Language", "Pump2", "no data")
-        ComboBox40.Items.Add(readedValue)
+        ComboBox40.Items.Insert(1, readedValue)
         readedValue = PolishFile.GetString("Language", "Pump3", "no data")
-        ComboBox40.Items.Add(readedValue)
+        ComboBox40.Items.Insert(2, readedValue)
         readedValue = PolishFile.GetString("Language", "Pump4", "no data")
-        ComboBox40.Items.Add(readedValue)
+        ComboBox40.Items.Insert(3, readedValue)
         readedValue = PolishFile.GetString("Language", "Pump5", "no data")
-        ComboBox40.Items.Add(readedValue)
+        ComboBox40.Items.Insert(4, readedValue)
 
 
         ' Two items are replaced, with On at index 0 and Off at index 1. ComboBox33 to ComboBox37
@@ -445,15 +445,15 @@ Partial Public Class Form1
         ComboBox39.Items.RemoveAt(0)
         ComboBox39.Items.RemoveAt(0)
         readedValue = PolishFile.GetString("Language", "Pump1", "no data")
-        ComboBox39.Items.Add(readedValue)
+        ComboBox39.Items.Insert(0, readedValue)
         readedValue = PolishFile.GetString("Language", "Pump2", "no data")
-        ComboBox39.Items.Add(readedValue)
+        ComboBox39.Items.Insert(1, readedValue)
         readedValue = PolishFile.GetString("Language", "Pump3", "no data")
-        ComboBox39.Items.Add(readedValue)
+        ComboBox39.Items.Insert(2, readedValue)
         readedValue = PolishFile.GetString("Language", "Pump4", "no data")
-        ComboBox39.Items.Add(readedValue)
+        ComboBox39.Items.Insert(3, readedValue)
         readedValue = PolishFile.GetString("Language", "Pump5", "no data")
-        ComboBox39.Items.Add(readedValue)
+        ComboBox39.Items.Insert(4, readedValue)
 
 
         readedValue = PolishFile.GetString("Language", "Choosepump", "no data")
@@ -466,15 +466,15 @@ Partial Public Class Form1
         ComboBox13.Items.RemoveAt(0)
         ComboBox13.Items.RemoveAt(0)
         readedValue = PolishFile.GetString("Language", "Pump1", "no data")
-        ComboBox13.Items.Add(readedValue)
+        ComboBox13.Items.Insert(0, readedValue)
         readedValue = PolishFile.GetString("Language", "Pump2", "no data")
-        ComboBox13.Items.Add(readedValue)
+        ComboBox13.Items.Insert(1, readedValue)
         readedValue = PolishFile.GetString("Language", "Pump3", "no data")
-        ComboBox13.Items.Add(readedValue)
+        ComboBox13.Items.Insert(2, readedValue)
         readedValue = PolishFile.GetString("Language", "Pump4", "no data")
-        ComboBox13.Items.Add(readedValue)
+        ComboBox13.Items.Insert(3, readedValue)
         readedValue = PolishFile.GetString("Language", "Pump5", "no data")
-        ComboBox13.Items.Add(readedValue)
+        ComboBox13.Items.Insert(4, readedValue)
 
         readedValue = PolishFile.GetString("Language", "Amount", "no data")
         Label84.Text = readedValue
