@@ -504,4 +504,86 @@ Partial Public Class Form1
         End Select
     End Sub
 
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        TSL1.Text = TimeString
+    End Sub
+
+    ' Shows the link as connect and disconnect leave it, also when the port closes under the
+    ' program.
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
+        If SerialPort1.IsOpen Then
+            TSL2.Text = "Connected"
+        Else
+            TSL2.Text = "Disconnected."
+        End If
+    End Sub
+
+    Private Sub Timer3_Tick(sender As Object, e As EventArgs) Handles Timer3.Tick
+
+    End Sub
+
+    Private Sub Label10_Click(sender As Object, e As EventArgs) Handles Label10.Click
+
+    End Sub
+
+    Private Sub Label204_Click(sender As Object, e As EventArgs) Handles Label204.Click
+
+    End Sub
+
+    Private Sub Label220_Click(sender As Object, e As EventArgs) Handles Label220.Click
+
+    End Sub
+
+    Private Sub Label221_Click(sender As Object, e As EventArgs) Handles Label221.Click
+
+    End Sub
+
+    Private Sub Label351_Click(sender As Object, e As EventArgs) Handles Label351.Click
+
+    End Sub
+
+    Private Sub Chart1_Click(sender As Object, e As EventArgs) Handles Chart1.Click
+
+    End Sub
+
+    Private Sub RichTextBox5_TextChanged(sender As Object, e As EventArgs) Handles RichTextBox5.TextChanged
+
+    End Sub
+
+    Private Sub CheckBox45_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox45.CheckedChanged
+
+    End Sub
+
+    Private Sub CheckBox123_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox123.CheckedChanged
+
+    End Sub
+
+    Private Sub NumericUpDown48_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown48.ValueChanged
+
+    End Sub
+
+    Private Sub NumericUpDown50_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown50.ValueChanged
+
+    End Sub
+
+    Private Sub Button158_Click(sender As Object, e As EventArgs) Handles Button158.Click
+
+    End Sub
+
+    Private Sub Button159_Click(sender As Object, e As EventArgs) Handles Button159.Click
+
+    End Sub
+
+    Private Sub Button160_Click(sender As Object, e As EventArgs) Handles Button160.Click
+
+    End Sub
+
+    Private Sub Button161_Click(sender As Object, e As EventArgs) Handles Button161.Click
+
+    End Sub
+
+    Private Sub Button172_Click(sender As Object, e As EventArgs) Handles Button172.Click
+
+    End Sub
+
 End Class
