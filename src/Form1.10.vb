@@ -260,4 +260,8 @@ Partial Public Class Form1
         kanal1()
 
     End Sub
+
+    Private Sub DateTimePicker8_ValueChanged(sender As Object, e As EventArgs) Handles DateTimePicker8.ValueChanged
+        kanal1()
+    End Sub
 End Class

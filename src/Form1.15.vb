@@ -44,8 +44,8 @@ Partial Public Class Form1
 
                 Dim time1 As String
 
-                ' The second dose time is 12 hours after the time in DateTimePicker24.
-                DateTimePicker5.Value = DateTimePicker24.Value.AddHours(12)
+                ' The second dose time is 12 hours after the time in DateTimePicker39.
+                DateTimePicker5.Value = DateTimePicker39.Value.AddHours(12)
                 time1 = DateTimePicker5.Value.ToShortTimeString & " / " & Label390.Text & "ml"
 
 
@@ -191,6 +191,18 @@ Partial Public Class Form1
         End Select
         ' Forces Label387 to repaint now instead of waiting for the next paint message.
         Me.Label387.Update()
+    End Sub
+
+    Private Sub ComboBox55_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox55.SelectedIndexChanged
+        kanal6()
+    End Sub
+
+    Private Sub NumericUpDown57_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown57.ValueChanged
+        kanal6()
+    End Sub
+
+    Private Sub DateTimePicker39_ValueChanged(sender As Object, e As EventArgs) Handles DateTimePicker39.ValueChanged
+        kanal6()
     End Sub
 
 End Class

@@ -153,6 +153,18 @@ Partial Public Class Form1
         kanal5()
     End Sub
 
+    Private Sub ComboBox54_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox54.SelectedIndexChanged
+        kanal7()
+    End Sub
+
+    Private Sub NumericUpDown56_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown56.ValueChanged
+        kanal7()
+    End Sub
+
+    Private Sub DateTimePicker38_ValueChanged(sender As Object, e As EventArgs) Handles DateTimePicker38.ValueChanged
+        kanal7()
+    End Sub
+
     Private Sub VTrackBar1_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
