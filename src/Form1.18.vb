@@ -2253,7 +2253,7 @@ Partial Public Class Form1
                 PictureBox7.BackgroundImage = My.Resources.but3s
             End If
 
-            If (remper22 > 0.46) And (remper22 <= 0.6) Then
+            If (remper22 > 0.45) And (remper22 <= 0.6) Then
                 PictureBox7.BackgroundImage = My.Resources.but4s
             End If
 
@@ -2724,5 +2724,27 @@ Partial Public Class Form1
 
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Reads settings 1964 and 1296 again and shows them in Label168 and Label382, as
+    ''' Button113 does.
+    ''' </summary>
+    Private Sub Button217_Click(sender As Object, e As EventArgs) Handles Button217.Click
+        Dim t, t2 As Integer
+        If SerialPort1.IsOpen Then
+            write("#" & "1" & Chr(13) & "1964" & Chr(13))
+            t = Val(rx)
+            t2 = t
+            t = t / 10
+            Label168.Text = t
+            Label168.Update()
+
+            write("#" & "1" & Chr(13) & "1296" & Chr(13))
+            t = Val(rx)
+            t = t * 10
+            t = t2 / t
+            Label382.Text = t
+        End If
     End Sub
 End Class

@@ -1,0 +1,101 @@
+''' <summary>
+''' Liquid setup tab: channel 1's container (capacity 530, liquid left 520, daily dose 150, all
+''' in tenths of a ml) as the refill and a click on its picture show it. The gauge images are
+''' placeholders of distinct heights: but0s is 41 px high, but1s 42 px ... but6s 47 px.
+''' </summary>
+Public Class LiquidSetupTests
+    Implements IClassFixture(Of Device)
+
+    ''' <summary>A click on a control that has no PerformClick, as the mouse gives it.</summary>
+    Private Shared Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Puts settings 2 up to the highest address given into the device with the program's
+    ''' restore (Button78), from a backup file in the program's format: the values given, 0 for
+    ''' every other setting. The program keeps the file open, so each backup gets its own name.
+    ''' </summary>
+    Private Shared Sub Hold(f As DrasaRex.Form1, settings As Dictionary(Of Integer, Integer))
+        Dim values As New List(Of String)
+        For address As Integer = 2 To settings.Keys.Max() Step 2
+            values.Add(If(settings.ContainsKey(address), settings(address), 0).ToString())
+        Next
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "doser-backup-" & String.Join("-", settings.Values) & ".mbf")
+        Using box As New RichTextBox With {.Text = String.Join(",", values)}
+            IO.File.WriteAllText(file, box.Rtf)
+        End Using
+        f.TabControl1.SelectedTab = f.TabPage9
+        Dialogs(Sub() f.Button78.PerformClick(), file)
+    End Sub
+
+    <Fact>
+    Public Sub RefillShowsFullContainer()
+        Dim f As DrasaRex.Form1 = StartForm()
+        Connect(f)
+        f.TabControl1.SelectedTab = f.TabPage8
+        f.TextBox1.Text = "600"
+        f.Button4.PerformClick()
+        Click(f.PictureBox1)
+        Assert.Equal({"600", "600", "10", "60"}, {f.Label186.Text, f.Label54.Text, f.Label144.Text, f.Label134.Text})
+        Assert.Equal(47, f.PictureBox1.BackgroundImage.Height)
+        f.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Fill ratios on each band edge of a 1000 ml container: a band includes its upper edge.
+    ''' A ratio above 1 matches no band and leaves the image as it was (height 0 here).
+    ''' </summary>
+    <Theory>
+    <InlineData(0, 41)>
+    <InlineData(300, 41)>
+    <InlineData(1500, 42)>
+    <InlineData(3000, 43)>
+    <InlineData(4500, 44)>
+    <InlineData(6000, 45)>
+    <InlineData(8000, 46)>
+    <InlineData(10000, 47)>
+    <InlineData(10010, 0)>
+    Public Sub GaugeBandPerFillEdge(remaining As Integer, height As Integer)
+        Dim f As DrasaRex.Form1 = StartForm()
+        Connect(f)
+        Hold(f, New Dictionary(Of Integer, Integer) From {{150, 100}, {520, remaining}, {530, 10000}})
+        f.TabControl1.SelectedTab = f.TabPage8
+        Dim before As Drawing.Image = f.PictureBox1.BackgroundImage
+        Click(f.PictureBox1)
+        Assert.Equal((remaining / 10).ToString(), f.Label54.Text)
+        If height = 0 Then
+            Assert.Same(before, f.PictureBox1.BackgroundImage)
+        Else
+            Assert.Equal(height, f.PictureBox1.BackgroundImage.Height)
+        End If
+        f.Close()
+    End Sub
+
+    ''' <summary>Refresh of the two GroupBox59 labels from settings 1964 (0) and 1296 (1).</summary>
+    <Fact>
+    Public Sub Button217RefreshesFrom1964And1296()
+        Dim f As DrasaRex.Form1 = StartForm()
+        Connect(f)
+        f.TabControl1.SelectedTab = f.TabPage4
+        f.Button217.PerformClick()
+        Assert.Equal({"0", "0"}, {f.Label168.Text, f.Label382.Text})
+        f.Close()
+    End Sub
+
+    ''' <summary>
+    ''' "Read settings" draws channel 3's gauge (534, 524, 154) with the same bands: a fill
+    ''' of 0.455 is in the band above 0.45. The settings it reads into ranged inputs are held
+    ''' in range.
+    ''' </summary>
+    <Fact>
+    Public Sub ReadSettingsGaugeChannel3AboveEdge()
+        Dim f As DrasaRex.Form1 = StartForm()
+        Connect(f)
+        Hold(f, New Dictionary(Of Integer, Integer) From {{128, 30}, {150, 100}, {152, 1000}, {154, 1000}, {156, 1000}, {158, 1000}, {194, 120}, {524, 4550}, {534, 10000}})
+        f.TabControl1.SelectedTab = f.TabPage1
+        Dialogs(Sub() f.Button113.PerformClick())
+        Assert.Equal(45, f.PictureBox7.BackgroundImage.Height)
+        f.Close()
+    End Sub
+End Class
