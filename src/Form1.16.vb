@@ -333,7 +333,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button9_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+    Private Sub Button9_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click, Button1.Click
         ' The text after "#87" is sent as it stands, trailing spaces included.
         write("#87" & vbCr & "Kore 5th doser  " & vbCr)
         ' rx is read as soon as write returns, so it shows whatever it held at that moment.

@@ -40,7 +40,7 @@ Partial Public Class Form1
         write("#2" & Chr(13) & 1660 & Chr(13) & 1 & Chr(13))
         RTB1.Text = RTB1.Text & "Memory backup encoding. Please wait.." & Chr(13)
         RTB1.Refresh()
-        RichTextBox1.Clear()
+        RichTextBox5.Clear()
         VProgressBar1a.Minimum = 2
         VProgressBar1a.Maximum = 4000
         GroupBox26.Text = "Memory backup progress"
@@ -65,7 +65,7 @@ Partial Public Class Form1
         ofd.ShowDialog(Me)
 
         Try
-            Ostream = File.AppendText(ofd.FileName)
+            Ostream = File.CreateText(ofd.FileName)
             Ostream.Write(RichTextBox5.Rtf)
             Ostream.Flush()
 
@@ -140,6 +140,31 @@ Partial Public Class Form1
         Next
         RTB1.Text = "Doser configuration successfully restored!"
         write("#2" & Chr(13) & 1660 & Chr(13) & 0 & Chr(13))
+
+    End Sub
+
+    Private Sub Button49_Click(sender As Object, e As EventArgs) Handles Button49.Click
+        If SerialPort1.IsOpen Then SerialPort1.Close()
+        connect()
+    End Sub
+
+    Private Sub Button26_Click(sender As Object, e As EventArgs) Handles Button26.Click
+
+    End Sub
+
+    Private Sub Button23_Click(sender As Object, e As EventArgs) Handles Button23.Click
+
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+
+    End Sub
+
+    Private Sub Button162_Click(sender As Object, e As EventArgs) Handles Button162.Click
+
+    End Sub
+
+    Private Sub Button168_Click(sender As Object, e As EventArgs) Handles Button168.Click
 
     End Sub
 
@@ -271,7 +296,7 @@ Partial Public Class Form1
 
         RTB1.Text = RTB1.Text & "Export settings in progress. Please wait.." & Chr(13)
         RTB1.Refresh()
-        RichTextBox1.Clear()
+        RichTextBox5.Clear()
         VProgressBar1a.Minimum = 2
         VProgressBar1a.Maximum = 1224
         GroupBox26.Text = "Export settings progress"
@@ -296,7 +321,7 @@ Partial Public Class Form1
         ofd.ShowDialog(Me)
 
         Try
-            Ostream = File.AppendText(ofd.FileName)
+            Ostream = File.CreateText(ofd.FileName)
             Ostream.Write(RichTextBox5.Rtf)
             Ostream.Flush()
 

@@ -1,0 +1,102 @@
+''' <summary>
+''' The System tab's doser management (issue 15): memory backup and restore, default settings,
+''' firmware upgrade, emergency connect, and the flag read of Button73.
+''' </summary>
+Public Class SystemTabTests
+    Implements IClassFixture(Of Device)
+
+    Private ReadOnly device As Device
+
+    Public Sub New(ByVal device As Device)
+        Me.device = device
+    End Sub
+
+    Private Shared Function Connected() As DrasaRex.Form1
+        Dim f As DrasaRex.Form1 = StartForm()
+        Connect(f)
+        f.TabControl1.SelectedTab = f.TabPage9
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Private Shared Sub Store(ByVal f As DrasaRex.Form1, ByVal address As Integer, ByVal value As Integer)
+        f.write("#2" & vbCr & address & vbCr & value & vbCr)
+    End Sub
+
+    Private Shared Function Setting(ByVal f As DrasaRex.Form1, ByVal address As Integer) As String
+        f.write("#1" & vbCr & address & vbCr)
+        Return f.rx
+    End Function
+
+    ' One run: an old backup is restored, settings change, and the backup is saved over the old
+    ' file; the program closes. In the next run the device is changed again and the file restored.
+    ' Both the old file's content and the restored text left in the buffer would bring back 7.
+    <Fact>
+    Public Sub BackupSavedOverAnOldFileRestoresItsValues()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "system-tab-backup.mbf")
+        IO.File.WriteAllText(file, "{\rtf1 7,}")
+        Dim f As DrasaRex.Form1 = Connected()
+        Dialogs(Sub() f.Button78.PerformClick(), file)
+        Assert.Equal("7", Setting(f, 2))
+        Store(f, 2, 11) : Store(f, 110, 22) : Store(f, 4000, 33)
+        Dialogs(Sub() f.Button59.PerformClick(), file, DialogResult.Yes)
+        Assert.True(f.IsDisposed)
+
+        f = Connected()
+        Store(f, 2, 44) : Store(f, 110, 55) : Store(f, 4000, 66)
+        Dialogs(Sub() f.Button78.PerformClick(), file)
+        Assert.Equal({"11", "22", "33"}, {Setting(f, 2), Setting(f, 110), Setting(f, 4000)})
+        Assert.Contains("successfully restored", f.RTB1.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DefaultSettingsResetTheDevice()
+        Dim f As DrasaRex.Form1 = Connected()
+        Store(f, 110, 77)
+        f.Button1.PerformClick()
+        Assert.Equal("150", Setting(f, 110))
+        Assert.Contains("Factory settings restored", f.RTB1.Text)
+        f.Close()
+    End Sub
+
+    ' 33,000 bytes are 258 blocks, so the block number wraps past 255. The image does not end in
+    ' byte 26, which the stand-in trims as padding.
+    <Fact>
+    Public Sub FirmwareUpgradeUploadsTheImage()
+        Dim image(32999) As Byte
+        For i As Integer = 0 To image.Length - 1
+            image(i) = CByte((i * 7 + i \ 256) Mod 256)
+        Next
+        image(image.Length - 1) = 1
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "system-tab-firmware.bin")
+        IO.File.WriteAllBytes(file, image)
+        IO.File.Delete(device.Firmware)
+        Dim f As DrasaRex.Form1 = Connected()
+        Dialogs(Sub() f.Button25.PerformClick())
+        Assert.EndsWith("Cancelled." & vbCr, f.RTB1.Text)
+        Dialogs(Sub() f.Button25.PerformClick(), file)
+        Assert.Equal(image, IO.File.ReadAllBytes(device.Firmware))
+        Assert.EndsWith("Firmware updated" & vbCr, f.RTB1.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub EmergencyConnectReopensAnOpenLink()
+        Dim f As DrasaRex.Form1 = Connected()
+        f.Button49.PerformClick()
+        Assert.Equal("Connected", f.TSL2.Text)
+        Assert.Equal("200", Setting(f, 126))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Button73ReadsSetting22()
+        Dim f As DrasaRex.Form1 = Connected()
+        Store(f, 22, 1)
+        f.Button73.PerformClick()
+        Assert.True(f.VCheckBox1.Checked)
+        Assert.Equal("RX", f.TSL3.Text)
+        f.Close()
+    End Sub
+End Class
