@@ -28,26 +28,7 @@ Public Class SystemTabTests
         Return f.rx
     End Function
 
-    ' Like Dialogs, but presses the file dialog's Save button once, from the message loop, so that
-    ' the dialog's question whether to overwrite the existing file gets its answer too.
-    Private Shared Sub SaveOver(ByVal action As Action, ByVal file As String)
-        Dim hidden As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
-        Dim pressed As New List(Of Form)
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick,
-            Sub()
-                For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If open.GetType().Name = "MessageBoxForm" Then
-                        open.DialogResult = DialogResult.OK
-                    ElseIf open.GetType().Name = "DialogForm" AndAlso Not pressed.Contains(open) Then
-                        pressed.Add(open)
-                        Dim dialog As Object = open.GetType().GetField("owner", hidden).GetValue(open)
-                        CType(GetType(FileDialog).GetField("fileNameComboBox", hidden).GetValue(dialog), ComboBox).Text = file
-                        open.BeginInvoke(Sub() GetType(FileDialog).GetMethod("OnClickOpenSaveButton", hidden).Invoke(dialog, {Nothing, EventArgs.Empty}))
-                    End If
-                Next
-            End Sub
-        t.Start()
+       t.Start()
         Try
             action()
         Finally
@@ -66,7 +47,7 @@ Public Class SystemTabTests
         Dialogs(Sub() f.Button78.PerformClick(), file)
         Assert.Equal("7", Setting(f, 2))
         Store(f, 2, 11) : Store(f, 110, 22) : Store(f, 4000, 33)
-        SaveOver(Sub() f.Button59.PerformClick(), file)
+        Dialogs(Sub() f.Button59.PerformClick(), file)
         Assert.True(f.IsDisposed)
 
         f = Connected()

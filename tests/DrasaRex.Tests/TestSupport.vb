@@ -32,6 +32,7 @@ Public Module TestSupport
     Public Function Dialogs(ByVal action As Action, Optional ByVal file As String = Nothing,
                             Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
         Dim texts As New List(Of String)
+        Dim answered As New List(Of Form)
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick,
             Sub()
@@ -41,12 +42,16 @@ Public Module TestSupport
                             texts.Add(CStr(open.GetType().GetField("msgbox_text", Hidden).GetValue(open)))
                             open.DialogResult = answer
                         Case "DialogForm"
-                            Dim dialog As Object = GetType(Form).Assembly.GetType("System.Windows.Forms.CommonDialog+DialogForm").GetField("owner", Hidden).GetValue(open)
+                            If answered.Contains(open) Then Continue For
+                            answered.Add(open)
+                            Dim dialog As Object = open.GetType().GetField("owner", Hidden).GetValue(open)
                             If file Is Nothing Then
                                 open.DialogResult = DialogResult.Cancel
                             Else
+                                ' Pressed later, so that a question the dialog asks itself (save over
+                                ' a file?) is answered by the next tick.
                                 CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(dialog), ComboBox).Text = file
-                                GetType(FileDialog).GetMethod("OnClickOpenSaveButton", Hidden).Invoke(dialog, {Nothing, EventArgs.Empty})
+                                open.BeginInvoke(Sub() GetType(FileDialog).GetMethod("OnClickOpenSaveButton", Hidden).Invoke(dialog, {Nothing, EventArgs.Empty}))
                             End If
                     End Select
                 Next
