@@ -28,14 +28,6 @@ Public Class SystemTabTests
         Return f.rx
     End Function
 
-       t.Start()
-        Try
-            action()
-        Finally
-            t.Dispose()
-        End Try
-    End Sub
-
     ' One run: an old backup is restored, settings change, and the backup is saved over the old
     ' file; the program closes. In the next run the device is changed again and the file restored.
     ' Both the old file's content and the restored text left in the buffer would bring back 7.
