@@ -2,11 +2,6 @@
 Public Class AtoTests
     Implements IClassFixture(Of Device)
 
-    ' The stand-in's log from position mark on, a line "#2 a v -> " per write.
-    Private Shared Function Log(Optional ByVal mark As Integer = 0) As String
-        Return IO.File.ReadAllText("/tmp/doser.log").Substring(mark)
-    End Function
-
     Private Shared Function ConnectedOnAtoTab() As DrasaRex.Form1
         Dim f As DrasaRex.Form1 = StartForm()
         Connect(f)

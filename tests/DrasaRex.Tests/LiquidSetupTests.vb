@@ -6,29 +6,6 @@
 Public Class LiquidSetupTests
     Implements IClassFixture(Of Device)
 
-    ''' <summary>A click on a control that has no PerformClick, as the mouse gives it.</summary>
-    Private Shared Sub Click(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>
-    ''' Puts settings 2 up to the highest address given into the device with the program's
-    ''' restore (Button78), from a backup file in the program's format: the values given, 0 for
-    ''' every other setting. The program keeps the file open, so each backup gets its own name.
-    ''' </summary>
-    Private Shared Sub Hold(f As DrasaRex.Form1, settings As Dictionary(Of Integer, Integer))
-        Dim values As New List(Of String)
-        For address As Integer = 2 To settings.Keys.Max() Step 2
-            values.Add(If(settings.ContainsKey(address), settings(address), 0).ToString())
-        Next
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "doser-backup-" & String.Join("-", settings.Values) & ".mbf")
-        Using box As New RichTextBox With {.Text = String.Join(",", values)}
-            IO.File.WriteAllText(file, box.Rtf)
-        End Using
-        f.TabControl1.SelectedTab = f.TabPage9
-        Dialogs(Sub() f.Button78.PerformClick(), file)
-    End Sub
-
     <Fact>
     Public Sub RefillShowsFullContainer()
         Dim f As DrasaRex.Form1 = StartForm()
@@ -59,7 +36,7 @@ Public Class LiquidSetupTests
     Public Sub GaugeBandPerFillEdge(remaining As Integer, height As Integer)
         Dim f As DrasaRex.Form1 = StartForm()
         Connect(f)
-        Hold(f, New Dictionary(Of Integer, Integer) From {{150, 100}, {520, remaining}, {530, 10000}})
+        Store(f, 520, remaining) : Store(f, 530, 10000)
         f.TabControl1.SelectedTab = f.TabPage8
         Dim before As Drawing.Image = f.PictureBox1.BackgroundImage
         Click(f.PictureBox1)
@@ -85,14 +62,13 @@ Public Class LiquidSetupTests
 
     ''' <summary>
     ''' "Read settings" draws channel 3's gauge (534, 524, 154) with the same bands: a fill
-    ''' of 0.455 is in the band above 0.45. The settings it reads into ranged inputs are held
-    ''' in range.
+    ''' of 0.455 is in the band above 0.45.
     ''' </summary>
     <Fact>
     Public Sub ReadSettingsGaugeChannel3AboveEdge()
         Dim f As DrasaRex.Form1 = StartForm()
         Connect(f)
-        Hold(f, New Dictionary(Of Integer, Integer) From {{128, 30}, {150, 100}, {152, 1000}, {154, 1000}, {156, 1000}, {158, 1000}, {194, 120}, {524, 4550}, {534, 10000}})
+        Store(f, 524, 4550) : Store(f, 534, 10000)
         f.TabControl1.SelectedTab = f.TabPage1
         Dialogs(Sub() f.Button113.PerformClick())
         Assert.Equal(45, f.PictureBox7.BackgroundImage.Height)

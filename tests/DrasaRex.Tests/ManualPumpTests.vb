@@ -2,25 +2,6 @@
 Public Class ManualPumpTests
     Implements IClassFixture(Of Device)
 
-    ' The stand-in's log from position mark on, a line "#2 a v -> " per write.
-    Private Shared Function Log(Optional ByVal mark As Integer = 0) As String
-        Return IO.File.ReadAllText("/tmp/doser.log").Substring(mark)
-    End Function
-
-    ' Lets the form handle its messages, Timer4's ticks among them, for ms milliseconds.
-    Private Shared Sub Wait(ByVal ms As Integer)
-        Dim sw As Stopwatch = Stopwatch.StartNew()
-        Do While sw.ElapsedMilliseconds < ms
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
-    End Sub
-
-    ' A click on a picture, which has no PerformClick.
-    Private Shared Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Shared Function ConnectedOnManualTab() As DrasaRex.Form1
         Dim f As DrasaRex.Form1 = StartForm()
         Connect(f)

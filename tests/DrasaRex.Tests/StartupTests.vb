@@ -22,14 +22,6 @@ Public Class StartupTests
         IO.File.Delete(IO.Path.Combine(Folder, "language.ini"))
     End Sub
 
-    Private Shared Sub Wait(ByVal seconds As Double)
-        Dim until As Date = Now.AddSeconds(seconds)
-        While Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-    End Sub
-
     <Fact>
     Public Sub ExitAndStartAgainRestoresPortNamesAndLanguage()
         Dim f As DrasaRex.Form1 = StartForm()
@@ -110,7 +102,7 @@ Public Class StartupTests
         Dim f As DrasaRex.Form1 = StartForm()
         Connect(f)
         f.SerialPort1.Close()
-        Wait(2.5)
+        Wait(2500)
         Assert.Equal("Disconnected.", f.TSL2.Text)
         Assert.InRange(Date.ParseExact(f.TSL1.Text, "HH:mm:ss", Nothing), Now.AddSeconds(-3), Now)
         f.Close()

@@ -19,15 +19,6 @@ Public Class SystemTabTests
         Return f
     End Function
 
-    Private Shared Sub Store(ByVal f As DrasaRex.Form1, ByVal address As Integer, ByVal value As Integer)
-        f.write("#2" & vbCr & address & vbCr & value & vbCr)
-    End Sub
-
-    Private Shared Function Setting(ByVal f As DrasaRex.Form1, ByVal address As Integer) As String
-        f.write("#1" & vbCr & address & vbCr)
-        Return f.rx
-    End Function
-
     ' One run: an old backup is restored, settings change, and the backup is saved over the old
     ' file; the program closes. In the next run the device is changed again and the file restored.
     ' Both the old file's content and the restored text left in the buffer would bring back 7.

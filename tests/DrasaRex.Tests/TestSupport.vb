@@ -70,6 +70,35 @@ Public Module TestSupport
         f.ComboBox1.SelectedItem = Port
         f.Button2.PerformClick()
     End Sub
+    ''' <summary>Lets the form handle its messages, timer ticks among them, for ms milliseconds.</summary>
+    Public Sub Wait(ByVal ms As Integer)
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Do While sw.ElapsedMilliseconds < ms
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>A click on a control that has no PerformClick, as the mouse gives it.</summary>
+    Public Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Hidden).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The stand-in's log from position mark on, a line "#2 a v -> " per write.</summary>
+    Public Function Log(Optional ByVal mark As Integer = 0) As String
+        Return IO.File.ReadAllText("/tmp/doser.log").Substring(mark)
+    End Function
+
+    ''' <summary>Writes a setting of the device over the program's own link.</summary>
+    Public Sub Store(ByVal f As DrasaRex.Form1, ByVal address As Integer, ByVal value As Integer)
+        f.write("#2" & vbCr & address & vbCr & value & vbCr)
+    End Sub
+
+    ''' <summary>Reads a setting of the device over the program's own link.</summary>
+    Public Function Setting(ByVal f As DrasaRex.Form1, ByVal address As Integer) As String
+        f.write("#1" & vbCr & address & vbCr)
+        Return f.rx
+    End Function
 End Module
 
 ''' <summary>
