@@ -4,7 +4,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Reads the start registers 1100–1114, sends a day-of-year value for each enabled channel and
+    ''' Reads the start registers 1100–1114, sends a day-of-year value for each checked channel and
     ''' fills the usage bars.
     ''' </summary>
     Private Sub Button10_Click_2(sender As Object, e As EventArgs) Handles Button10.Click
@@ -85,29 +85,29 @@ Partial Public Class Form1
         ' instead of restarting. .Days drops the picker's time of day.
         DS_rok = DS.Subtract(CD1st.AddDays(-1)).Days
         ' DS2200:Current day in year
-        If (CheckBox30.Enabled = True) Then
+        If (CheckBox30.Checked = True) Then
             ' A "#2" request carries the register and then the value. It is sent only while
-            ' CheckBox30 is enabled.
+            ' CheckBox30 is checked.
             write("#2" & Chr(13) & 2200 & Chr(13) & DS_rok & Chr(13))
         End If
 
         DD_rok = DD.Subtract(DD1st.AddDays(-1)).Days
         'DD2202:Current day in year
-        If (CheckBox29.Enabled = True) Then
+        If (CheckBox29.Checked = True) Then
             write("#2" & Chr(13) & 2202 & Chr(13) & DD_rok & Chr(13))
         End If
 
 
         ZO_rok = ZO.Subtract(ED1st.AddDays(-1)).Days
         ' ZO2204:Current day in year
-        If (CheckBox28.Enabled = True) Then
+        If (CheckBox28.Checked = True) Then
             write("#2" & Chr(13) & 2204 & Chr(13) & ZO_rok & Chr(13))
         End If
 
 
         GP_rok = GP.Subtract(FD1st.AddDays(-1)).Days
         'GP2206:Current day in year
-        If (CheckBox27.Enabled = True) Then
+        If (CheckBox27.Checked = True) Then
             write("#2" & Chr(13) & 2206 & Chr(13) & GP_rok & Chr(13))
         End If
 
@@ -115,28 +115,28 @@ Partial Public Class Form1
         ' FT uses register 2208, between GP's 2206 and CB's 2210.
         FT_rok = FT.Subtract(JD1st.AddDays(-1)).Days
         'FT2208:Current day in year
-        If (CheckBox33.Enabled = True) Then
+        If (CheckBox33.Checked = True) Then
             write("#2" & Chr(13) & 2208 & Chr(13) & FT_rok & Chr(13))
         End If
 
 
         CB_rok = CB.Subtract(GD1st.AddDays(-1)).Days
         'CB2210:Current day in year
-        If (CheckBox34.Enabled = True) Then
+        If (CheckBox34.Checked = True) Then
             write("#2" & Chr(13) & 2210 & Chr(13) & CB_rok & Chr(13))
         End If
 
 
         EL_rok = EL.Subtract(HD1st.AddDays(-1)).Days
         'EL2212:Current day in year
-        If (CheckBox35.Enabled = True) Then
+        If (CheckBox35.Checked = True) Then
             write("#2" & Chr(13) & 2212 & Chr(13) & EL_rok & Chr(13))
         End If
 
 
         MU_rok = MU.Subtract(ID1st.AddDays(-1)).Days
         'MU2214:Current day in year
-        If (CheckBox36.Enabled = True) Then
+        If (CheckBox36.Checked = True) Then
             write("#2" & Chr(13) & 2214 & Chr(13) & MU_rok & Chr(13))
         End If
 
@@ -260,7 +260,7 @@ Partial Public Class Form1
 
             ' Works from the bottom up so each row is copied before the row above overwrites it.
             ' Index 39 is overwritten, so the list stays at 40 rows.
-            For position = 38 To start Step -1
+            For position = 38 To start - 1 Step -1
                 tmpArray = ListBox1.Items(position)
 
                 ' Starting at character 3 drops the two-digit row number and keeps up to 71
@@ -310,7 +310,7 @@ Partial Public Class Form1
             RTB1.Text = RTB1.Text + " pozycja:" & position
             read_item()
             ' Works top down so each row is read before it is overwritten.
-            For index = position To 38
+            For index = position - 1 To 38
                 tmpArray = ListBox1.Items(index + 1)
                 val = Mid(tmpArray, 3, 71)
                 item1 = Format(index + 1, "00") & val
@@ -337,6 +337,14 @@ Partial Public Class Form1
         lc = 0
         read_item()
 
+
+    End Sub
+
+    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
+        read_item()
+    End Sub
+
+    Private Sub ListBox1_Click(sender As Object, e As EventArgs) Handles ListBox1.Click
 
     End Sub
 
@@ -630,6 +638,118 @@ EE:
 
 
     Private Sub GroupBox6_Enter(sender As Object, e As EventArgs) Handles GroupBox6.Enter
+
+    End Sub
+
+    Private Sub DateTimePicker1_ValueChanged(sender As Object, e As EventArgs) Handles DateTimePicker1.ValueChanged
+
+    End Sub
+
+    Private Sub DateTimePicker2_ValueChanged(sender As Object, e As EventArgs) Handles DateTimePicker2.ValueChanged
+
+    End Sub
+
+    Private Sub DateTimePicker6_ValueChanged(sender As Object, e As EventArgs) Handles DateTimePicker6.ValueChanged
+
+    End Sub
+
+    Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown1.ValueChanged
+
+    End Sub
+
+    Private Sub NumericUpDown5_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown5.ValueChanged
+
+    End Sub
+
+    Private Sub VTrackBar5_ValueChanged(sender As Object, e As EventArgs) Handles VTrackBar5.ValueChanged
+
+    End Sub
+
+    Private Sub VTrackBar6_ValueChanged(sender As Object, e As EventArgs) Handles VTrackBar6.ValueChanged
+
+    End Sub
+
+    Private Sub VTrackBar10_ValueChanged(sender As Object, e As EventArgs) Handles VTrackBar10.ValueChanged
+
+    End Sub
+
+    Private Sub VTrackBar11_ValueChanged(sender As Object, e As EventArgs) Handles VTrackBar11.ValueChanged
+
+    End Sub
+
+    Private Sub VTrackBar12_ValueChanged(sender As Object, e As EventArgs) Handles VTrackBar12.ValueChanged
+
+    End Sub
+
+    Private Sub VTrackBar13_ValueChanged(sender As Object, e As EventArgs) Handles VTrackBar13.ValueChanged
+
+    End Sub
+
+    Private Sub VTrackBar14_ValueChanged(sender As Object, e As EventArgs) Handles VTrackBar14.ValueChanged
+
+    End Sub
+
+    Private Sub VTrackBar16_ValueChanged(sender As Object, e As EventArgs) Handles VTrackBar16.ValueChanged
+
+    End Sub
+
+    Private Sub VTrackBar17_ValueChanged(sender As Object, e As EventArgs) Handles VTrackBar17.ValueChanged
+
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+
+    End Sub
+
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+
+    End Sub
+
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+
+    End Sub
+
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+
+    End Sub
+
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
+
+    End Sub
+
+    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
+
+    End Sub
+
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
+
+    End Sub
+
+    Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
+
+    End Sub
+
+    Private Sub Button39_Click(sender As Object, e As EventArgs) Handles Button39.Click
+
+    End Sub
+
+    Private Sub Button40_Click(sender As Object, e As EventArgs) Handles Button40.Click
+
+    End Sub
+
+    Private Sub Button163_Click(sender As Object, e As EventArgs) Handles Button163.Click
+
+    End Sub
+
+    Private Sub Button171_Click(sender As Object, e As EventArgs) Handles Button171.Click
+
+    End Sub
+
+    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
+
+    End Sub
+
+    Private Sub Label47_Click(sender As Object, e As EventArgs) Handles Label47.Click
 
     End Sub
 End Class
