@@ -1,18 +1,4 @@
-''' <summary>The light controls on the form: spectrum, PAR scenario, schedule list, clouds (issue 13).</summary>
-Public Class LightTests
-    ' Form1_Load fills ListBox1 with the 40 placeholder rows (start-up branch); until that is
-    ' merged, the test adds them in Button75's row format.
-    Private Shared Function StartWithSchedule() As DrasaRex.Form1
-        Dim f As DrasaRex.Form1 = StartForm()
-        If f.ListBox1.Items.Count = 0 Then
-            For i As Integer = 1 To 40
-                f.ListBox1.Items.Add(Format(i, "00") & "   00:00   23:59   100   100   100   100   100   100   100   100")
-            Next
-        End If
-        Return f
-    End Function
-
-    ' Puts an entry into the schedule editor: times "HH:mm" and the levels in row order.
+'    ' Puts an entry into the schedule editor: times "HH:mm" and the levels in row order.
     Private Shared Sub Edit(ByVal f As DrasaRex.Form1, ByVal start As String, ByVal [stop] As String, ParamArray levels() As Integer)
         f.DateTimePicker6.Value = Date.Today.Add(TimeSpan.Parse(start))
         f.DateTimePicker7.Value = Date.Today.Add(TimeSpan.Parse([stop]))
@@ -91,7 +77,7 @@ Public Class LightTests
 
     <Fact>
     Public Sub InsertingPutsTheEntryAtTheSelectedRowAndMovesTheRestDown()
-        Dim f As DrasaRex.Form1 = StartWithSchedule()
+        Dim f As DrasaRex.Form1 = StartForm()
         InsertTwo(f)
         Assert.Equal({"01" & B, "02" & A, "03" & Placeholder}, f.ListBox1.Items.Cast(Of String).Take(3))
         Assert.Equal(40, f.ListBox1.Items.Count)
@@ -101,7 +87,7 @@ Public Class LightTests
 
     <Fact>
     Public Sub DeletingRemovesTheSelectedRowAndFillsRow40FromTheEditor()
-        Dim f As DrasaRex.Form1 = StartWithSchedule()
+        Dim f As DrasaRex.Form1 = StartForm()
         InsertTwo(f)
         f.ListBox1.SelectedIndex = 0
         f.Button21.PerformClick()
@@ -118,7 +104,7 @@ Public Class LightTests
 
     <Fact>
     Public Sub SelectingARowLoadsItIntoTheEditorAndNoSelectionAsksForOne()
-        Dim f As DrasaRex.Form1 = StartWithSchedule()
+        Dim f As DrasaRex.Form1 = StartForm()
         InsertTwo(f)
         f.ListBox1.SelectedIndex = 2
         f.ListBox1.SelectedIndex = 1
