@@ -1,4 +1,6 @@
-'    ' Puts an entry into the schedule editor: times "HH:mm" and the levels in row order.
+''' <summary>The light controls on the form: spectrum, PAR scenario, schedule list, clouds (issue 13).</summary>
+Public Class LightTests
+    ' Puts an entry into the schedule editor: times "HH:mm" and the levels in row order.
     Private Shared Sub Edit(ByVal f As DrasaRex.Form1, ByVal start As String, ByVal [stop] As String, ParamArray levels() As Integer)
         f.DateTimePicker6.Value = Date.Today.Add(TimeSpan.Parse(start))
         f.DateTimePicker7.Value = Date.Today.Add(TimeSpan.Parse([stop]))
