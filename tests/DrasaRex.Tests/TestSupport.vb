@@ -33,6 +33,8 @@ Public Module TestSupport
                             Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
         Dim texts As New List(Of String)
         Dim answered As New List(Of Form)
+        ' Mono's file dialog opens in the desktop folder and refuses every name while that is missing.
+        IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick,
             Sub()
