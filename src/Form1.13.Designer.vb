@@ -283,6 +283,7 @@ Partial Class Form1
         Me.HelpProvider1.SetShowHelp(Me.Label253, CType(resources.GetObject("Label253.ShowHelp"), Boolean))
         Me.HelpProvider2.SetShowHelp(Me.Label253, CType(resources.GetObject("Label253.ShowHelp1"), Boolean))
         Me.GroupBox15.Controls.Add(Me.Button76)
+        Me.GroupBox15.Controls.Add(Me.Button77)
         Me.GroupBox15.Controls.Add(Me.Button69)
         Me.GroupBox15.Controls.Add(Me.Label252)
         Me.GroupBox15.Controls.Add(Me.Label251)

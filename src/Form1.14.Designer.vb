@@ -559,7 +559,6 @@ Partial Class Form1
         Me.Controls.Add(Me.Label267)
         Me.Controls.Add(Me.Label306)
         Me.Controls.Add(Me.VButton1)
-        Me.Controls.Add(Me.Button77)
         Me.Controls.Add(Me.Button81)
         Me.Controls.Add(Me.Label305)
         Me.Controls.Add(Me.NumericUpDown37)

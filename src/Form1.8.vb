@@ -264,7 +264,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Undoes Button72: 1022 goes back to 100 and 1024 to 0.
     ''' </summary>
-    Private Sub Button81_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button81_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button81.Click
         write("#2" & Chr(13) & 1022 & Chr(13) & 100 & Chr(13))
         write("#2" & Chr(13) & 1024 & Chr(13) & 0 & Chr(13))
     End Sub
@@ -292,7 +292,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Reads addresses 2 to 1024 in steps of 2 (512 values) into a .bsf file, then closes the form.
     ''' </summary>
-    Private Sub Button76_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button76_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button76.Click
 
         RTB1.Text = RTB1.Text & "Export settings in progress. Please wait.." & Chr(13)
         RTB1.Refresh()
@@ -331,7 +331,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button77_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button77_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button77.Click
         Dim I As Long
 
         Dim ofd = New OpenFileDialog()

@@ -199,7 +199,7 @@ Public Class LightDeviceTests
     End Sub
 
     <Fact>
-    Public Sub CloudPreviewSendsModeDimLevelAndStart()
+    Public Sub CloudPreviewSendsModeDimLevelAndStartAndStopUndoesIt()
         Dim f As DrasaRex.Form1 = StartForm()
         Connect(f)
         f.ComboBox5.SelectedIndex = 1
@@ -207,6 +207,9 @@ Public Class LightDeviceTests
         Dim mark As Integer = Log().Length
         Assert.Empty(Dialogs(Sub() f.Button72.PerformClick()))
         Assert.Equal({"#2 968 1 -> ", "#2 1022 50 -> ", "#2 1024 1 -> "}, Log(mark).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries))
+        mark = Log().Length
+        f.Button81.PerformClick()
+        Assert.Equal({"#2 1022 100 -> ", "#2 1024 0 -> "}, Log(mark).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries))
         f.Close()
     End Sub
 End Class

@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Liquid setup tab: channel 1's container (capacity 530, liquid left 520, daily dose 150, all
 ''' in tenths of a ml) as the refill and a click on its picture show it. The gauge images are
-''' placeholders of distinct heights: but0s is 41 px high, but1s 42 px ... but6s 47 px.
+''' placeholders of distinct heights: but0s is 41 px high, but1s 42 px ... but6s 47 px. Channel 3
+''' refills with the registers its gauge reads (534, 524, 154).
 ''' </summary>
 Public Class LiquidSetupTests
     Implements IClassFixture(Of Device)
@@ -16,6 +17,14 @@ Public Class LiquidSetupTests
         Click(f.PictureBox1)
         Assert.Equal({"600", "600", "10", "60"}, {f.Label186.Text, f.Label54.Text, f.Label144.Text, f.Label134.Text})
         Assert.Equal(47, f.PictureBox1.BackgroundImage.Height)
+        f.TextBox3.Text = "400"
+        f.Button27.PerformClick()
+        Assert.Equal({"400", "400", "10", "40"}, {f.Label193.Text, f.Label91.Text, f.Label146.Text, f.Label136.Text})
+        Assert.Equal(47, f.PictureBox7.BackgroundImage.Height)
+        Dim mark As Integer = Log().Length
+        f.TextBox3.Text = "many"
+        Assert.Equal({"Make sure you have entered the correct data!"}, Dialogs(Sub() f.Button27.PerformClick()))
+        Assert.Equal("", Log(mark))
         f.Close()
     End Sub
 

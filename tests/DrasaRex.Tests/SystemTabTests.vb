@@ -22,6 +22,7 @@ Public Class SystemTabTests
     ' One run: an old backup is restored, settings change, and the backup is saved over the old
     ' file; the program closes. In the next run the device is changed again and the file restored.
     ' Both the old file's content and the restored text left in the buffer would bring back 7.
+    ' The basic settings file (2 to 1022) is exported, which closes the program too, and imported.
     <Fact>
     Public Sub BackupSavedOverAnOldFileRestoresItsValues()
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "system-tab-backup.mbf")
@@ -38,6 +39,17 @@ Public Class SystemTabTests
         Dialogs(Sub() f.Button78.PerformClick(), file)
         Assert.Equal({"11", "22", "33"}, {Setting(f, 2), Setting(f, 110), Setting(f, 4000)})
         Assert.Contains("successfully restored", f.RTB1.Text)
+        Dim bsf As String = IO.Path.Combine(IO.Path.GetTempPath(), "system-tab-settings.bsf")
+        IO.File.Delete(bsf)
+        Store(f, 1022, 9)
+        Dialogs(Sub() f.Button76.PerformClick(), bsf)
+        Assert.True(f.IsDisposed)
+
+        f = Connected()
+        Store(f, 2, 1) : Store(f, 110, 2) : Store(f, 1022, 3)
+        Dialogs(Sub() f.Button77.PerformClick(), bsf)
+        Assert.Equal({"11", "22", "9"}, {Setting(f, 2), Setting(f, 110), Setting(f, 1022)})
+        Assert.Contains("successfully imported", f.RTB1.Text)
         f.Close()
     End Sub
 
