@@ -229,6 +229,7 @@ ErrorHandle:
     Private Sub TechnicalSupportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TechnicalSupportToolStripMenuItem.Click
         GroupBox35.Visible = True
         GroupBox35.BringToFront()
+        ScrollControlIntoView(GroupBox35)
     End Sub
 
     Private Sub Label407_Click(sender As Object, e As EventArgs) Handles Label407.Click

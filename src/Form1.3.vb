@@ -637,9 +637,9 @@ Partial Public Class Form1
         ComboBox44.Items.RemoveAt(0)
         ComboBox44.Items.RemoveAt(0)
         Ra_1 = La_1.GetString("Language", "Language1", "no data")
-        ComboBox44.Items.Add(Ra_1)
+        ComboBox44.Items.Insert(0, Ra_1)
         Ra_1 = La_1.GetString("Language", "Language2", "no data")
-        ComboBox44.Items.Add(Ra_1)
+        ComboBox44.Items.Insert(1, Ra_1)
         ' Two ATO modes, Atomode1 at index 0. Exactly two designer entries are expected.
         ComboBox41.Items.RemoveAt(0)
         ComboBox41.Items.RemoveAt(0)

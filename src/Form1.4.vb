@@ -847,9 +847,9 @@ Partial Public Class Form1
         ComboBox44.Items.RemoveAt(0)
         ComboBox44.Items.RemoveAt(0)
         readedValue = PolishFile.GetString("Language", "Language1", "no data")
-        ComboBox44.Items.Add(readedValue)
+        ComboBox44.Items.Insert(0, readedValue)
         readedValue = PolishFile.GetString("Language", "Language2", "no data")
-        ComboBox44.Items.Add(readedValue)
+        ComboBox44.Items.Insert(1, readedValue)
 
 
         ' Atomode1 goes to index 0 and Atomode2 to index 1.
