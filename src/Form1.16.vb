@@ -180,7 +180,7 @@ Partial Public Class Form1
     Private Sub PictureBox29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox29.Click
         ' The label text is the only record of this pump's state. pumpflag is shared by all five
         ' pump buttons, so only one pump can be switched on by hand at a time.
-        If Label43.Text = "Off" Then
+        If Label43.Text <> "On" Then
             If pumpflag = 0 Then
                 Label43.Text = "On"
                 PictureBox29.Image = My.Resources.but_on
@@ -202,7 +202,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox30.Click
-        If Label40.Text = "Off" Then
+        If Label40.Text <> "On" Then
             If pumpflag = 0 Then
                 Label40.Text = "On"
                 PictureBox30.Image = My.Resources.but_on
@@ -221,7 +221,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox31.Click
-        If Label14.Text = "Off" Then
+        If Label14.Text <> "On" Then
             If pumpflag = 0 Then
                 Label14.Text = "On"
                 PictureBox31.Image = My.Resources.but_on
@@ -240,7 +240,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox32.Click
-        If Label16.Text = "Off" Then
+        If Label16.Text <> "On" Then
             If pumpflag = 0 Then
                 Label16.Text = "On"
                 PictureBox32.Image = My.Resources.but_on
@@ -259,7 +259,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox33.Click
-        If Label201.Text = "Off" Then
+        If Label201.Text <> "On" Then
             If pumpflag = 0 Then
                 Label201.Text = "On"
                 PictureBox33.Image = My.Resources.but_on

@@ -420,33 +420,34 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button27_Click_3(sender As Object, e As EventArgs) Handles Button27.Click
-        If refill(TextBox3.Text, 524, 534) Then PictureBox7_Click(sender, e)
+        refill(TextBox3.Text, 524, 534, AddressOf PictureBox7_Click)
     End Sub
 
     Private Sub Button31_Click_1(sender As Object, e As EventArgs) Handles Button31.Click
-        If refill(TextBox4.Text, 526, 536) Then PictureBox19_Click(sender, e)
+        refill(TextBox4.Text, 526, 536, AddressOf PictureBox19_Click)
     End Sub
 
     Private Sub Button33_Click(sender As Object, e As EventArgs) Handles Button33.Click
-        If refill(TextBox8.Text, 528, 538) Then PictureBox20_Click(sender, e)
+        refill(TextBox8.Text, 528, 538, AddressOf PictureBox20_Click)
     End Sub
 
     ''' <summary>
     ''' The refill of channels 3 to 5, as Button4 and Button17 send it: the amount in tenths goes to
-    ''' the liquid-left and capacity registers, then 652 is set to 0. A bad amount sends nothing.
+    ''' the liquid-left and capacity registers, then 652 is set to 0, and the channel's gauge is
+    ''' refreshed. A bad amount sends nothing; an error in the refresh shows the same message.
     ''' </summary>
-    Private Function refill(ByVal amount As String, ByVal left As Integer, ByVal capacity As Integer) As Boolean
+    Private Sub refill(ByVal amount As String, ByVal left As Integer, ByVal capacity As Integer, ByVal gauge As EventHandler)
         On Error GoTo EE
         Dim tmp1 As Integer = CDbl(amount) * 10
         write("#2" & Chr(13) & left & Chr(13) & tmp1 & Chr(13))
         write("#2" & Chr(13) & capacity & Chr(13) & tmp1 & Chr(13))
         write("#2" & Chr(13) & 652 & Chr(13) & 0 & Chr(13))
         pause(500)
-        Return True
+        gauge(Me, EventArgs.Empty)
+        Exit Sub
 EE:
         MsgBox("Make sure you have entered the correct data!", MsgBoxStyle.Information, "Not proper data")
-        Return False
-    End Function
+    End Sub
 
     Private Sub VProgressBar1a_ValueChanged(sender As Object, e As EventArgs) Handles VProgressBar1a.ValueChanged
 

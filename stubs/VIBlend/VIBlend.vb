@@ -1,7 +1,7 @@
 ' Stand-in for the third-party VIBlend WinForms control suite, which no package registry serves.
 ' It holds only the types and members this program uses. Each control derives from its Windows
-' Forms counterpart, so text, value, checked state and events work as there; theme, corner and
-' animation properties are only stored and change nothing.
+' Forms counterpart, so text, value, checked state and events work as there; a text box draws its
+' default text while empty. Theme, corner and animation properties are only stored and change nothing.
 Namespace VIBlend.Utilities
     Public Enum VIBLEND_THEME
         VISTABLUE
@@ -57,6 +57,18 @@ Namespace VIBlend.WinForms.Controls
         Public Property ControlBorderColor As Color
         Public Property DefaultText As String
         Public Property DefaultTextFont As Font
+
+        ' While the box is empty and has no focus, its default text is drawn in grey over it.
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            MyBase.WndProc(m)
+            ' Gaining or losing the focus (WM_SETFOCUS, WM_KILLFOCUS) shows or hides it.
+            If m.Msg = &H7 OrElse m.Msg = &H8 Then Invalidate()
+            If m.Msg = &HF AndAlso Text = "" AndAlso Not Focused Then
+                Using g As Graphics = CreateGraphics()
+                    TextRenderer.DrawText(g, DefaultText, If(DefaultTextFont, Font), ClientRectangle, SystemColors.GrayText, TextFormatFlags.Left)
+                End Using
+            End If
+        End Sub
     End Class
 
     Public Class vTrackBar

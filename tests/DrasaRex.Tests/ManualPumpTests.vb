@@ -41,19 +41,26 @@ Public Class ManualPumpTests
         f.Close()
     End Sub
 
+    ' Started in Polish, so the pump's label is "Wył." as polish() leaves it; the first click switches it on.
     <Fact>
     Public Sub PumpSwitchesOnAndOff()
+        Dim language As String = IO.Path.Combine(DrasaRex.My.MyProject.Application.Info.DirectoryPath, "language.ini")
+        IO.File.WriteAllText(language, "[Settings]" & vbCrLf & "language=1" & vbCrLf)
         Dim f As DrasaRex.Form1 = ConnectedOnManualTab()
-        f.Label43.Text = "Off" ' its caption in the designer
-        Dim mark As Integer = Log().Length
-        Click(f.PictureBox29)
-        Assert.Equal("On", f.Label43.Text)
-        Assert.Equal(48, f.PictureBox29.Image.Height) ' but_on
-        Click(f.PictureBox29)
-        Assert.Equal("Off", f.Label43.Text)
-        Assert.Equal(49, f.PictureBox29.Image.Height) ' but_off
-        Assert.Equal("#2 100 1 -> |#2 100 0 -> |", Log(mark).Replace(vbLf, "|"))
-        f.Close()
+        Try
+            Assert.Equal("Wył.", f.Label43.Text)
+            Dim mark As Integer = Log().Length
+            Click(f.PictureBox29)
+            Assert.Equal("On", f.Label43.Text)
+            Assert.Equal(48, f.PictureBox29.Image.Height) ' but_on
+            Click(f.PictureBox29)
+            Assert.Equal("Off", f.Label43.Text)
+            Assert.Equal(49, f.PictureBox29.Image.Height) ' but_off
+            Assert.Equal("#2 100 1 -> |#2 100 0 -> |", Log(mark).Replace(vbLf, "|"))
+        Finally
+            f.Close()
+            IO.File.Delete(language)
+        End Try
     End Sub
 
     <Fact>
