@@ -298,10 +298,10 @@ Partial Public Class Form1
         ' Dividing the strings converts both to Double using the current culture. Example: 12.5 /
         ' 50 = 0.25, which selects but2s.
         Dim ff3 As String = Label54.Text / Label186.Text 'hitrost v sek/rt/ 
-        ' If Label144 is zero the result is Infinity, or NaN when both values are zero. Converting
-        ' either to Integer throws OverflowException. Other results round to a whole number, with
-        ' ties going to even.
-        Dim ff4 As Integer = Label54.Text / Label144.Text 'stevilo obratov/min
+        ' If Label144 is zero the division is skipped and ff4 stays 0. Other results round to a
+        ' whole number, with ties going to even.
+        Dim ff4 As Integer = 0
+        If Label144.Text <> 0 Then ff4 = Label54.Text / Label144.Text 'stevilo obratov/min
         Label134.Text = ff4
 
         ' Each band includes its upper bound, so 0.03 still selects but0s. A ratio below 0 or
@@ -347,8 +347,9 @@ Partial Public Class Form1
         temp2 = (temp2 / 100)
         Label145.Text = (temp2)
         Label145.Update()
-        ' A zero in Label145 makes the Integer conversion throw OverflowException.
-        Dim ff4 As Integer = (Label55.Text / Label145.Text) 'stevilo obratov/min
+        ' A zero in Label145 skips the division and leaves ff4 at 0.
+        Dim ff4 As Integer = 0
+        If Label145.Text <> 0 Then ff4 = (Label55.Text / Label145.Text) 'stevilo obratov/min
         Label135.Text = ff4
         Dim ff3 As String = Label55.Text / Label192.Text 'hitrost v sek/rt/
         If ff3 >= 0 And ff3 <= 0.03 Then
@@ -390,8 +391,9 @@ Partial Public Class Form1
         temp2 = (temp2 / 100)
         Label146.Text = (temp2)
         Label146.Update()
-        ' A zero in Label146 makes the Integer conversion throw OverflowException.
-        Dim ff4 As Integer = (Label91.Text / Label146.Text) 'stevilo obratov/min
+        ' A zero in Label146 skips the division and leaves ff4 at 0.
+        Dim ff4 As Integer = 0
+        If Label146.Text <> 0 Then ff4 = (Label91.Text / Label146.Text) 'stevilo obratov/min
         Label136.Text = ff4
         Dim ff3 As String = Label91.Text / Label193.Text 'hitrost v sek/rt/
 

@@ -25,12 +25,13 @@ Public Class LiquidSetupTests
         f.TextBox3.Text = "many"
         Assert.Equal({"Make sure you have entered the correct data!"}, Dialogs(Sub() f.Button27.PerformClick()))
         Assert.Equal("", Log(mark))
-        ' With a daily dose of 0 the gauge refresh fails; the message shows and the form stays open.
+        ' With a daily dose of 0 the gauge shows 0 doses left.
         Store(f, 154, 0)
         f.TextBox3.Text = "400"
         mark = Log().Length
-        Assert.Equal({"Make sure you have entered the correct data!"}, Dialogs(Sub() f.Button27.PerformClick()))
+        Assert.Empty(Dialogs(Sub() f.Button27.PerformClick()))
         Assert.StartsWith("#2 524 4000 -> |#2 534 4000 -> |#2 652 0 -> |", Log(mark).Replace(vbLf, "|"))
+        Assert.Equal("0", f.Label136.Text)
         Assert.False(f.IsDisposed)
         Store(f, 154, 100)
         f.Close()
