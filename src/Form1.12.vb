@@ -46,9 +46,9 @@ Partial Public Class Form1
         Label147.Update()
 
         ' Both operands are read back from label text, so the three labels above must be filled
-        ' first. A zero in Label147 makes the result infinite or NaN, and storing that in an Int32
-        ' throws.
-        Dim quotient As Int32 = Label92.Text / Label147.Text
+        ' first. A zero in Label147 skips the division and leaves quotient at 0.
+        Dim quotient As Int32 = 0
+        If Label147.Text <> 0 Then quotient = Label92.Text / Label147.Text
 
         Label137.Text = quotient
 
@@ -106,7 +106,8 @@ Partial Public Class Form1
         Label148.Text = pH_mV2
         Label148.Update()
 
-        Dim quotient As Int32 = Label123.Text / Label148.Text
+        Dim quotient As Int32 = 0
+        If Label148.Text <> 0 Then quotient = Label123.Text / Label148.Text
 
         Label138.Text = quotient
 
