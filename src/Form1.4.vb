@@ -957,9 +957,10 @@ Partial Public Class Form1
         ' marker. The test runs after each read, so the marker has already been appended to rx
         ' when the loop exits.
         While pbuff_receive(0) <> 26       'Chr(26)=SUB or Ctrl+Z
-            ' Waits until at least one byte is buffered, so the Read below always has a byte to
-            ' take.
-            While SerialPort1.BytesToRead <= 0
+            ' Waits until at least one byte is buffered or ReadTimeout has passed. If no byte
+            ' arrives, the Read below times out and the error goes to err_COM.
+            Dim waitTimer As System.Diagnostics.Stopwatch = System.Diagnostics.Stopwatch.StartNew()
+            While SerialPort1.BytesToRead <= 0 AndAlso waitTimer.ElapsedMilliseconds < SerialPort1.ReadTimeout
             End While
             ' Reads exactly one byte into element 0, which is the byte the loop test checks next.
             SerialPort1.Read(pbuff_receive, 0, 1)

@@ -84,11 +84,26 @@ Public Class SystemTabTests
         f.Close()
     End Sub
 
+    ''' <summary>
+    ''' Emergency connect reopens the link. A device that stops answering ends a read in the
+    ''' connection message once the timeouts have passed, and Connect opens the link again.
+    ''' </summary>
     <Fact>
     Public Sub EmergencyConnectReopensAnOpenLink()
         Dim f As DrasaRex.Form1 = Connected()
         f.Button49.PerformClick()
         Assert.Equal("Connected", f.TSL2.Text)
+        Assert.Equal("200", Setting(f, 126))
+        Dim doser As String = IO.File.ReadAllText("/tmp/doser.pid").Trim()
+        Process.Start("kill", "-STOP " & doser).WaitForExit()
+        Try
+            Assert.StartsWith("Please check connection", Dialogs(Sub() f.Button73.PerformClick()).Single())
+        Finally
+            Process.Start("kill", "-CONT " & doser).WaitForExit()
+        End Try
+        Assert.Equal("Disconnected.", f.TSL2.Text)
+        f.TabControl1.SelectedTab = f.TabPage1
+        Connect(f)
         Assert.Equal("200", Setting(f, 126))
         f.Close()
     End Sub
