@@ -27,7 +27,7 @@ Partial Public Class Form1
         Next
 
         Dim FileToOpen As New OpenFileDialog
-        Dim sr As StreamReader
+        Dim sr As StreamReader = Nothing
         RichTextBox4.Clear()
         FileToOpen.Filter = "DrasaRex Script [*.pss*]|*.pss|All Files [*.*]|*.*"
         FileToOpen.CheckFileExists = True
@@ -37,13 +37,15 @@ Partial Public Class Form1
         ' above, so it stays empty and the Else branch reports "Canceled!".
         Try
 
-            FileToOpen.OpenFile()
+            FileToOpen.OpenFile().Close()
             sr = File.OpenText(FileToOpen.FileName)
             ' The file is loaded as RTF, and only the box's plain Text is parsed below, so any
             ' formatting is dropped.
             RichTextBox4.Rtf = sr.ReadToEnd()
         Catch ex As Exception
 
+        Finally
+            If sr IsNot Nothing Then sr.Close()
         End Try
         RichTextBox4.Update()
 
