@@ -161,7 +161,7 @@ Partial Public Class Form1
         If DS_h > ProgressBar5.Maximum Then
             ProgressBar5.Value = 2700
         Else
-            ProgressBar5.Value = DS_h
+            ProgressBar5.Value = Math.Max(DS_h, ProgressBar5.Minimum)
         End If
 
 
@@ -170,21 +170,21 @@ Partial Public Class Form1
         If DD_h > ProgressBar2.Maximum Then
             ProgressBar2.Value = 2700
         Else
-            ProgressBar2.Value = DD_h
+            ProgressBar2.Value = Math.Max(DD_h, ProgressBar2.Minimum)
         End If
         ProgressBar3.Maximum = 2700
         ProgressBar3.Minimum = 0
         If ZO_h > ProgressBar3.Maximum Then
             ProgressBar3.Value = 2700
         Else
-            ProgressBar3.Value = ZO_h
+            ProgressBar3.Value = Math.Max(ZO_h, ProgressBar3.Minimum)
         End If
         ProgressBar4.Maximum = 2700
         ProgressBar4.Minimum = 0
         If GP_h > ProgressBar4.Maximum Then
             ProgressBar4.Value = 2700
         Else
-            ProgressBar4.Value = GP_h
+            ProgressBar4.Value = Math.Max(GP_h, ProgressBar4.Minimum)
         End If
 
 
@@ -193,7 +193,7 @@ Partial Public Class Form1
         If FT_h > ProgressBar6.Maximum Then
             ProgressBar6.Value = 2700
         Else
-            ProgressBar6.Value = FT_h
+            ProgressBar6.Value = Math.Max(FT_h, ProgressBar6.Minimum)
         End If
 
         ProgressBar7.Maximum = 2700
@@ -201,7 +201,7 @@ Partial Public Class Form1
         If CB_h > ProgressBar7.Maximum Then
             ProgressBar7.Value = 2700
         Else
-            ProgressBar7.Value = CB_h
+            ProgressBar7.Value = Math.Max(CB_h, ProgressBar7.Minimum)
         End If
 
         ProgressBar8.Maximum = 2700
@@ -209,7 +209,7 @@ Partial Public Class Form1
         If EL_h > ProgressBar8.Maximum Then
             ProgressBar8.Value = 2700
         Else
-            ProgressBar8.Value = EL_h
+            ProgressBar8.Value = Math.Max(EL_h, ProgressBar8.Minimum)
         End If
 
         ProgressBar9.Maximum = 2700
@@ -217,7 +217,7 @@ Partial Public Class Form1
         If MU_h > ProgressBar9.Maximum Then
             ProgressBar9.Value = 2700
         Else
-            ProgressBar9.Value = MU_h
+            ProgressBar9.Value = Math.Max(MU_h, ProgressBar9.Minimum)
         End If
 
         ' Repaints the bars at once instead of waiting for the message loop.

@@ -161,6 +161,11 @@ Public Class LightDeviceTests
         Assert.Empty(Dialogs(Sub() f.Button51.PerformClick()))
         Assert.Equal(dates, From p In Pickers(f) Select p.Value.Date)
         Assert.Contains("#2 2200 4384 -> ", Log())
+        ' A start date after today counts no run time yet.
+        f.DateTimePicker19.Value = Today.AddDays(10)
+        Assert.Empty(Dialogs(Sub() f.Button10.PerformClick()))
+        Assert.Empty(Dialogs(Sub() f.Button51.PerformClick()))
+        Assert.Equal(0, f.ProgressBar5.Value)
         f.Close()
     End Sub
 
