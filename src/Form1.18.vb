@@ -2120,8 +2120,8 @@ Partial Public Class Form1
             ' gives 42.5, stored as 42, and the ratio is 0.42.
             remper22 = Label54.Text / Label186.Text
             ' Number of doses left, rounded to a whole number. With remaining 42 and a dose reply
-            ' of 125 (12.5, stored as 12), 42 / 12 = 3.5 is shown as 4.
-            convperm44 = Label54.Text / Label144.Text
+            ' of 125 (12.5, stored as 12), 42 / 12 = 3.5 is shown as 4. A dose of 0 shows 0.
+            convperm44 = If(Label144.Text <> 0, Label54.Text / Label144.Text, 0)
             Label134.Text = convperm44
             ' Gauge bands: up to 0.03 gives but0s, then 0.15, 0.3, 0.45, 0.6, 0.8 and 1 for but1s
             ' to but6s. A ratio below 0 or above 1 matches no band and leaves the previous image
@@ -2178,7 +2178,7 @@ Partial Public Class Form1
             Label145.Text = dose
             Label145.Update()
 
-            convperm44 = Label55.Text / Label145.Text
+            convperm44 = If(Label145.Text <> 0, Label55.Text / Label145.Text, 0)
             Label135.Text = convperm44
 
 
@@ -2232,7 +2232,7 @@ Partial Public Class Form1
             dose = dose / 100
             Label146.Text = dose
             Label146.Update()
-            convperm44 = Label91.Text / Label146.Text
+            convperm44 = If(Label146.Text <> 0, Label91.Text / Label146.Text, 0)
             Label136.Text = convperm44
 
             remper22 = Label91.Text / Label193.Text
@@ -2285,7 +2285,7 @@ Partial Public Class Form1
             dose = dose / 100
             Label147.Text = dose
             Label147.Update()
-            convperm44 = Label92.Text / Label147.Text
+            convperm44 = If(Label147.Text <> 0, Label92.Text / Label147.Text, 0)
             Label137.Text = convperm44
 
             remper22 = Label92.Text / Label194.Text
@@ -2340,7 +2340,7 @@ Partial Public Class Form1
             dose = dose / 100
             Label148.Text = dose
             Label148.Update()
-            convperm44 = Label123.Text / Label148.Text
+            convperm44 = If(Label148.Text <> 0, Label123.Text / Label148.Text, 0)
             Label138.Text = convperm44
 
             remper22 = Label123.Text / Label195.Text
@@ -2395,7 +2395,7 @@ Partial Public Class Form1
             dose = dose / 100
             Label368.Text = dose
             Label368.Update()
-            convperm44 = Label358.Text / Label368.Text
+            convperm44 = If(Label368.Text <> 0, Label358.Text / Label368.Text, 0)
             Label372.Text = convperm44
 
             remper22 = Label358.Text / Label357.Text
@@ -2451,7 +2451,7 @@ Partial Public Class Form1
             dose = dose / 100
             Label368.Text = dose
             Label368.Update()
-            convperm44 = Label358.Text / Label368.Text
+            convperm44 = If(Label368.Text <> 0, Label358.Text / Label368.Text, 0)
             Label372.Text = convperm44
 
             remper22 = Label358.Text / Label357.Text
@@ -2502,7 +2502,7 @@ Partial Public Class Form1
             dose = dose / 100
             Label366.Text = dose
             Label366.Update()
-            convperm44 = Label356.Text / Label366.Text
+            convperm44 = If(Label366.Text <> 0, Label356.Text / Label366.Text, 0)
             Label371.Text = convperm44
 
             remper22 = Label356.Text / Label355.Text
@@ -2554,7 +2554,7 @@ Partial Public Class Form1
             dose = dose / 100
             Label366.Text = dose
             Label366.Update()
-            convperm44 = Label356.Text / Label366.Text
+            convperm44 = If(Label366.Text <> 0, Label356.Text / Label366.Text, 0)
             Label371.Text = convperm44
 
             remper22 = Label356.Text / Label355.Text

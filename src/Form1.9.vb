@@ -535,8 +535,8 @@ EE:
         Dim f1 As Integer
         Dim rx1 As String
         ' The ratios are taken from the label texts, that is from the scaled values as displayed.
-        ' f1 is rounded to a whole number.
-        f1 = Label55.Text / Label145.Text
+        ' f1 is rounded to a whole number, and stays 0 when the dose is 0.
+        If Label145.Text <> 0 Then f1 = Label55.Text / Label145.Text
         Label135.Text = f1
         rx1 = Label55.Text / Label192.Text
         ' The bands run without gaps from 0 to 1, so at most one image is chosen; 5 / 20 = 0.25
@@ -617,7 +617,7 @@ EE:
 
         ' Both ratios use the displayed label values. The image bands match those in Button17.
         rx1 = Label54.Text / Label186.Text
-        f1 = Label54.Text / Label144.Text
+        If Label144.Text <> 0 Then f1 = Label54.Text / Label144.Text
         Label134.Text = f1
         If rx1 >= 0 And rx1 <= 0.03 Then
             PictureBox1.BackgroundImage = My.Resources.but0s

@@ -80,7 +80,8 @@ Public Class LiquidSetupTests
 
     ''' <summary>
     ''' "Read settings" draws channel 3's gauge (534, 524, 154) with the same bands: a fill
-    ''' of 0.455 is in the band above 0.45.
+    ''' of 0.455 is in the band above 0.45. With daily doses of 0 (150 to 158, 1908, 1910), each
+    ''' channel shows 0 doses left as read, and channels 1 to 5 as their gauge's click shows it.
     ''' </summary>
     <Fact>
     Public Sub ReadSettingsGaugeChannel3AboveEdge()
@@ -90,6 +91,21 @@ Public Class LiquidSetupTests
         f.TabControl1.SelectedTab = f.TabPage1
         Dialogs(Sub() f.Button113.PerformClick())
         Assert.Equal(45, f.PictureBox7.BackgroundImage.Height)
+        Dim dosesLeft() As Label = {f.Label134, f.Label135, f.Label136, f.Label137, f.Label138}
+        Dim doses() As Integer = {150, 152, 154, 156, 158, 1908, 1910}
+        For Each address As Integer In doses
+            Store(f, address, 0)
+        Next
+        Dialogs(Sub() f.Button113.PerformClick())
+        Assert.Equal({"0", "0", "0", "0", "0", "0", "0"}, From l In dosesLeft.Concat({f.Label372, f.Label371}) Select l.Text)
+        Array.ForEach(dosesLeft, Sub(l) l.Text = "")
+        For Each gauge As Control In {f.PictureBox1, f.PictureBox2, f.PictureBox7, f.PictureBox19, f.PictureBox20}
+            Click(gauge)
+        Next
+        Assert.Equal({"0", "0", "0", "0", "0"}, From l In dosesLeft Select l.Text)
+        For Each address As Integer In doses
+            Store(f, address, If(address = 150, 100, 1000))
+        Next
         f.Close()
     End Sub
 End Class
