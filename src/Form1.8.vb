@@ -573,7 +573,7 @@ Partial Public Class Form1
         If rana11 > ProgressBar5.Maximum Then
             ProgressBar5.Value = 2700
         Else
-            ProgressBar5.Value = rana11
+            ProgressBar5.Value = Math.Max(rana11, ProgressBar5.Minimum)
         End If
 
         ProgressBar2.Maximum = 2700
@@ -581,7 +581,7 @@ Partial Public Class Form1
         If rana12 > ProgressBar2.Maximum Then
             ProgressBar2.Value = 2700
         Else
-            ProgressBar2.Value = rana12
+            ProgressBar2.Value = Math.Max(rana12, ProgressBar2.Minimum)
         End If
 
         ProgressBar3.Maximum = 2700
@@ -589,7 +589,7 @@ Partial Public Class Form1
         If rana13 > ProgressBar3.Maximum Then
             ProgressBar3.Value = 2700
         Else
-            ProgressBar3.Value = rana13
+            ProgressBar3.Value = Math.Max(rana13, ProgressBar3.Minimum)
         End If
 
         ProgressBar4.Maximum = 2700
@@ -597,7 +597,7 @@ Partial Public Class Form1
         If rana14 > ProgressBar4.Maximum Then
             ProgressBar4.Value = 2700
         Else
-            ProgressBar4.Value = rana14
+            ProgressBar4.Value = Math.Max(rana14, ProgressBar4.Minimum)
         End If
 
         ProgressBar5.Refresh()
