@@ -84,7 +84,7 @@ Partial Public Class Form1
         Dim I As Long
         write("#2" & Chr(13) & 1660 & Chr(13) & 1 & Chr(13))
         Dim ofd = New OpenFileDialog()
-        Dim Ostream As StreamReader
+        Dim Ostream As StreamReader = Nothing
         RichTextBox5.Clear()
         ofd.Filter = "DrasaRex Script [*.mbf*]|*.mbf|" & "All Files [*.*]|*.*"
         ofd.CheckFileExists = True
@@ -92,11 +92,13 @@ Partial Public Class Form1
         ofd.ShowDialog(Me)
 
         Try
-            ofd.OpenFile()
+            ofd.OpenFile().Close()
             Ostream = File.OpenText(ofd.FileName)
             RichTextBox5.Rtf = Ostream.ReadToEnd
 
         Catch ex As Exception
+        Finally
+            If Ostream IsNot Nothing Then Ostream.Close()
         End Try
         RichTextBox5.Update()
         Dim txt As String
@@ -335,18 +337,20 @@ Partial Public Class Form1
         Dim I As Long
 
         Dim ofd = New OpenFileDialog()
-        Dim Ostream As StreamReader
+        Dim Ostream As StreamReader = Nothing
         RichTextBox5.Clear()
         ofd.Filter = "Basic Settings File [*.bsf*]|*.bsf|" & "All Files [*.*]|*.*"
         ofd.CheckFileExists = True
         ofd.Title = "Open .bsf file"
         ofd.ShowDialog(Me)
         Try
-            ofd.OpenFile()
+            ofd.OpenFile().Close()
             Ostream = File.OpenText(ofd.FileName)
             RichTextBox5.Rtf = Ostream.ReadToEnd
 
         Catch ex As Exception
+        Finally
+            If Ostream IsNot Nothing Then Ostream.Close()
         End Try
         RichTextBox5.Update()
         Dim txt As String
