@@ -40,9 +40,9 @@ Partial Public Class Form1
 
         write("#1" & vbCr & 156 & vbCr)
         ' Hundredths are kept here, so "725" becomes "7.25".
-        Dim pH_mV2 As String = Val(rx)
-        pH_mV2 = (pH_mV2 / 100)
-        Label147.Text = pH_mV2
+        Dim dose As String = Val(rx)
+        dose = (dose / 100)
+        Label147.Text = dose
         Label147.Update()
 
         ' Both operands are read back from label text, so the three labels above must be filled
@@ -54,29 +54,29 @@ Partial Public Class Form1
 
         ' This uses Label194, which holds the rounded whole number rather than the tenths. For
         ' example, Label92 "12.5" over Label194 "50" gives 0.25 and selects but2s.
-        Dim ph As String = Label92.Text / Label194.Text
+        Dim fill As String = Label92.Text / Label194.Text
 
         ' The String is converted to a number for each comparison. Only ratios from 0 to 1 change
         ' the image; any other value leaves the previous image in place.
-        If ph >= 0 And ph <= 0.03 Then
+        If fill >= 0 And fill <= 0.03 Then
             PictureBox19.BackgroundImage = My.Resources.but0s
         End If
-        If ph > 0.03 And ph <= 0.15 Then
+        If fill > 0.03 And fill <= 0.15 Then
             PictureBox19.BackgroundImage = My.Resources.but1s
         End If
-        If ph > 0.15 And ph <= 0.3 Then
+        If fill > 0.15 And fill <= 0.3 Then
             PictureBox19.BackgroundImage = My.Resources.but2s
         End If
-        If ph > 0.3 And ph <= 0.45 Then
+        If fill > 0.3 And fill <= 0.45 Then
             PictureBox19.BackgroundImage = My.Resources.but3s
         End If
-        If ph > 0.45 And ph <= 0.6 Then
+        If fill > 0.45 And fill <= 0.6 Then
             PictureBox19.BackgroundImage = My.Resources.but4s
         End If
-        If ph > 0.6 And ph <= 0.8 Then
+        If fill > 0.6 And fill <= 0.8 Then
             PictureBox19.BackgroundImage = My.Resources.but5s
         End If
-        If ph > 0.8 And ph <= 1 Then
+        If fill > 0.8 And fill <= 1 Then
             PictureBox19.BackgroundImage = My.Resources.but6s
         End If
 
@@ -101,9 +101,9 @@ Partial Public Class Form1
         Label123.Update()
 
         write("#1" & vbCr & 158 & vbCr)
-        Dim pH_mV2 As String = Val(rx)
-        pH_mV2 = (pH_mV2 / 100)
-        Label148.Text = pH_mV2
+        Dim dose As String = Val(rx)
+        dose = (dose / 100)
+        Label148.Text = dose
         Label148.Update()
 
         Dim quotient As Int32 = 0
@@ -111,27 +111,27 @@ Partial Public Class Form1
 
         Label138.Text = quotient
 
-        Dim ph As String = Label123.Text / Label195.Text
+        Dim fill As String = Label123.Text / Label195.Text
 
-        If ph >= 0 And ph <= 0.03 Then
+        If fill >= 0 And fill <= 0.03 Then
             PictureBox20.BackgroundImage = My.Resources.but0s
         End If
-        If ph > 0.03 And ph <= 0.15 Then
+        If fill > 0.03 And fill <= 0.15 Then
             PictureBox20.BackgroundImage = My.Resources.but1s
         End If
-        If ph > 0.15 And ph <= 0.3 Then
+        If fill > 0.15 And fill <= 0.3 Then
             PictureBox20.BackgroundImage = My.Resources.but2s
         End If
-        If ph > 0.3 And ph <= 0.45 Then
+        If fill > 0.3 And fill <= 0.45 Then
             PictureBox20.BackgroundImage = My.Resources.but3s
         End If
-        If ph > 0.45 And ph <= 0.6 Then
+        If fill > 0.45 And fill <= 0.6 Then
             PictureBox20.BackgroundImage = My.Resources.but4s
         End If
-        If ph > 0.6 And ph <= 0.8 Then
+        If fill > 0.6 And fill <= 0.8 Then
             PictureBox20.BackgroundImage = My.Resources.but5s
         End If
-        If ph > 0.8 And ph <= 1 Then
+        If fill > 0.8 And fill <= 1 Then
             PictureBox20.BackgroundImage = My.Resources.but6s
         End If
     End Sub
