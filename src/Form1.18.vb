@@ -27,11 +27,11 @@ Partial Public Class Form1
         Dim factor, m, t, t2, temp1 As Integer
         Dim t1, t3, t4, t5, t6, x9 As Byte
         ' unit is Decimal, so the tenths survive the division by 10. The Integer variables (t, m,
-        ' capacity, remaining, dose, convperm44) round every quotient to a whole number, half to
+        ' capacity, remaining, dose, dosesLeft) round every quotient to a whole number, half to
         ' even: 12.5 becomes 12 and 13.5 becomes 14.
         Dim unit As Decimal
-        Dim st, temp, temp2, t7, str3, str4, HH, LL, H, L, remper22 As String
-        Dim capacity, remaining, dose, convperm44 As Integer
+        Dim st, temp, temp2, t7, str3, str4, HH, LL, H, L, fillRatio As String
+        Dim capacity, remaining, dose, dosesLeft As Integer
         Dim x1, x2, x3, x4, x5, x6, x7 As Integer
         Dim x71, x72, x73, x74, x75, x76, x77, x78 As Integer
         Dim y1, y2, y3, y4, y5, y6, y7 As Integer
@@ -2118,40 +2118,40 @@ Partial Public Class Form1
             ' Fill ratio of channel 1, computed from the label texts, so it uses the already
             ' rounded whole numbers. Example: capacity reply 1000 gives 100, remaining reply 425
             ' gives 42.5, stored as 42, and the ratio is 0.42.
-            remper22 = Label54.Text / Label186.Text
+            fillRatio = Label54.Text / Label186.Text
             ' Number of doses left, rounded to a whole number. With remaining 42 and a dose reply
             ' of 125 (12.5, stored as 12), 42 / 12 = 3.5 is shown as 4. A dose of 0 shows 0.
-            convperm44 = If(Label144.Text <> 0, Label54.Text / Label144.Text, 0)
-            Label134.Text = convperm44
+            dosesLeft = If(Label144.Text <> 0, Label54.Text / Label144.Text, 0)
+            Label134.Text = dosesLeft
             ' Gauge bands: up to 0.03 gives but0s, then 0.15, 0.3, 0.45, 0.6, 0.8 and 1 for but1s
             ' to but6s. A ratio below 0 or above 1 matches no band and leaves the previous image
             ' in place. In the example, 0.42 shows but3s.
-            If (remper22 >= 0) And (remper22 <= 0.03) Then
+            If (fillRatio >= 0) And (fillRatio <= 0.03) Then
                 PictureBox1.BackgroundImage = My.Resources.but0s
             End If
 
-            If (remper22 > 0.03) And (remper22 <= 0.15) Then
+            If (fillRatio > 0.03) And (fillRatio <= 0.15) Then
                 PictureBox1.BackgroundImage = My.Resources.but1s
             End If
 
-            If (remper22 > 0.15) And (remper22 <= 0.3) Then
+            If (fillRatio > 0.15) And (fillRatio <= 0.3) Then
                 PictureBox1.BackgroundImage = My.Resources.but2s
             End If
 
-            If (remper22 > 0.3) And (remper22 <= 0.45) Then
+            If (fillRatio > 0.3) And (fillRatio <= 0.45) Then
                 PictureBox1.BackgroundImage = My.Resources.but3s
             End If
 
-            If (remper22 > 0.45) And (remper22 <= 0.6) Then
+            If (fillRatio > 0.45) And (fillRatio <= 0.6) Then
                 PictureBox1.BackgroundImage = My.Resources.but4s
 
             End If
 
-            If (remper22 > 0.6) And (remper22 <= 0.8) Then
+            If (fillRatio > 0.6) And (fillRatio <= 0.8) Then
                 PictureBox1.BackgroundImage = My.Resources.but5s
             End If
 
-            If (remper22 > 0.8) And (remper22 <= 1) Then
+            If (fillRatio > 0.8) And (fillRatio <= 1) Then
                 PictureBox1.BackgroundImage = My.Resources.but6s
 
             End If
@@ -2178,38 +2178,38 @@ Partial Public Class Form1
             Label145.Text = dose
             Label145.Update()
 
-            convperm44 = If(Label145.Text <> 0, Label55.Text / Label145.Text, 0)
-            Label135.Text = convperm44
+            dosesLeft = If(Label145.Text <> 0, Label55.Text / Label145.Text, 0)
+            Label135.Text = dosesLeft
 
 
-            remper22 = Label55.Text / Label192.Text
+            fillRatio = Label55.Text / Label192.Text
 
-            If (remper22 >= 0) And (remper22 <= 0.03) Then
+            If (fillRatio >= 0) And (fillRatio <= 0.03) Then
                 PictureBox2.BackgroundImage = My.Resources.but0s
             End If
 
-            If (remper22 > 0.03) And (remper22 <= 0.15) Then
+            If (fillRatio > 0.03) And (fillRatio <= 0.15) Then
                 PictureBox2.BackgroundImage = My.Resources.but1s
             End If
 
-            If (remper22 > 0.15) And (remper22 <= 0.3) Then
+            If (fillRatio > 0.15) And (fillRatio <= 0.3) Then
                 PictureBox2.BackgroundImage = My.Resources.but2s
             End If
 
-            If (remper22 > 0.3) And (remper22 <= 0.45) Then
+            If (fillRatio > 0.3) And (fillRatio <= 0.45) Then
                 PictureBox2.BackgroundImage = My.Resources.but3s
             End If
 
-            If (remper22 > 0.45) And (remper22 <= 0.6) Then
+            If (fillRatio > 0.45) And (fillRatio <= 0.6) Then
                 PictureBox2.BackgroundImage = My.Resources.but4s
 
             End If
 
-            If (remper22 > 0.6) And (remper22 <= 0.8) Then
+            If (fillRatio > 0.6) And (fillRatio <= 0.8) Then
                 PictureBox2.BackgroundImage = My.Resources.but5s
             End If
 
-            If (remper22 > 0.8) And (remper22 <= 1) Then
+            If (fillRatio > 0.8) And (fillRatio <= 1) Then
                 PictureBox2.BackgroundImage = My.Resources.but6s
 
             End If
@@ -2232,36 +2232,36 @@ Partial Public Class Form1
             dose = dose / 100
             Label146.Text = dose
             Label146.Update()
-            convperm44 = If(Label146.Text <> 0, Label91.Text / Label146.Text, 0)
-            Label136.Text = convperm44
+            dosesLeft = If(Label146.Text <> 0, Label91.Text / Label146.Text, 0)
+            Label136.Text = dosesLeft
 
-            remper22 = Label91.Text / Label193.Text
+            fillRatio = Label91.Text / Label193.Text
 
-            If (remper22 >= 0) And (remper22 <= 0.03) Then
+            If (fillRatio >= 0) And (fillRatio <= 0.03) Then
                 PictureBox7.BackgroundImage = My.Resources.but0s
             End If
 
-            If (remper22 > 0.03) And (remper22 <= 0.15) Then
+            If (fillRatio > 0.03) And (fillRatio <= 0.15) Then
                 PictureBox7.BackgroundImage = My.Resources.but1s
             End If
 
-            If (remper22 > 0.15) And (remper22 <= 0.3) Then
+            If (fillRatio > 0.15) And (fillRatio <= 0.3) Then
                 PictureBox7.BackgroundImage = My.Resources.but2s
             End If
 
-            If (remper22 > 0.3) And (remper22 <= 0.45) Then
+            If (fillRatio > 0.3) And (fillRatio <= 0.45) Then
                 PictureBox7.BackgroundImage = My.Resources.but3s
             End If
 
-            If (remper22 > 0.45) And (remper22 <= 0.6) Then
+            If (fillRatio > 0.45) And (fillRatio <= 0.6) Then
                 PictureBox7.BackgroundImage = My.Resources.but4s
             End If
 
-            If (remper22 > 0.6) And (remper22 <= 0.8) Then
+            If (fillRatio > 0.6) And (fillRatio <= 0.8) Then
                 PictureBox7.BackgroundImage = My.Resources.but5s
             End If
 
-            If (remper22 > 0.8) And (remper22 <= 1) Then
+            If (fillRatio > 0.8) And (fillRatio <= 1) Then
                 PictureBox7.BackgroundImage = My.Resources.but6s
             End If
 
@@ -2285,37 +2285,37 @@ Partial Public Class Form1
             dose = dose / 100
             Label147.Text = dose
             Label147.Update()
-            convperm44 = If(Label147.Text <> 0, Label92.Text / Label147.Text, 0)
-            Label137.Text = convperm44
+            dosesLeft = If(Label147.Text <> 0, Label92.Text / Label147.Text, 0)
+            Label137.Text = dosesLeft
 
-            remper22 = Label92.Text / Label194.Text
+            fillRatio = Label92.Text / Label194.Text
 
-            If (remper22 >= 0) And (remper22 <= 0.03) Then
+            If (fillRatio >= 0) And (fillRatio <= 0.03) Then
                 PictureBox19.BackgroundImage = My.Resources.but0s
             End If
 
-            If (remper22 > 0.03) And (remper22 <= 0.15) Then
+            If (fillRatio > 0.03) And (fillRatio <= 0.15) Then
                 PictureBox19.BackgroundImage = My.Resources.but1s
             End If
 
-            If (remper22 > 0.15) And (remper22 <= 0.3) Then
+            If (fillRatio > 0.15) And (fillRatio <= 0.3) Then
                 PictureBox19.BackgroundImage = My.Resources.but2s
             End If
 
-            If (remper22 > 0.3) And (remper22 <= 0.45) Then
+            If (fillRatio > 0.3) And (fillRatio <= 0.45) Then
                 PictureBox19.BackgroundImage = My.Resources.but3s
             End If
 
-            If (remper22 > 0.45) And (remper22 <= 0.6) Then
+            If (fillRatio > 0.45) And (fillRatio <= 0.6) Then
                 PictureBox19.BackgroundImage = My.Resources.but4s
 
             End If
 
-            If (remper22 > 0.6) And (remper22 <= 0.8) Then
+            If (fillRatio > 0.6) And (fillRatio <= 0.8) Then
                 PictureBox19.BackgroundImage = My.Resources.but5s
             End If
 
-            If (remper22 > 0.8) And (remper22 <= 1) Then
+            If (fillRatio > 0.8) And (fillRatio <= 1) Then
                 PictureBox19.BackgroundImage = My.Resources.but6s
 
             End If
@@ -2340,36 +2340,36 @@ Partial Public Class Form1
             dose = dose / 100
             Label148.Text = dose
             Label148.Update()
-            convperm44 = If(Label148.Text <> 0, Label123.Text / Label148.Text, 0)
-            Label138.Text = convperm44
+            dosesLeft = If(Label148.Text <> 0, Label123.Text / Label148.Text, 0)
+            Label138.Text = dosesLeft
 
-            remper22 = Label123.Text / Label195.Text
+            fillRatio = Label123.Text / Label195.Text
 
-            If (remper22 >= 0) And (remper22 <= 0.03) Then
+            If (fillRatio >= 0) And (fillRatio <= 0.03) Then
                 PictureBox20.BackgroundImage = My.Resources.but0s
             End If
 
-            If (remper22 > 0.03) And (remper22 <= 0.15) Then
+            If (fillRatio > 0.03) And (fillRatio <= 0.15) Then
                 PictureBox20.BackgroundImage = My.Resources.but1s
             End If
 
-            If (remper22 > 0.15) And (remper22 <= 0.3) Then
+            If (fillRatio > 0.15) And (fillRatio <= 0.3) Then
                 PictureBox20.BackgroundImage = My.Resources.but2s
             End If
 
-            If (remper22 > 0.3) And (remper22 <= 0.45) Then
+            If (fillRatio > 0.3) And (fillRatio <= 0.45) Then
                 PictureBox20.BackgroundImage = My.Resources.but3s
             End If
 
-            If (remper22 > 0.45) And (remper22 <= 0.6) Then
+            If (fillRatio > 0.45) And (fillRatio <= 0.6) Then
                 PictureBox20.BackgroundImage = My.Resources.but4s
             End If
 
-            If (remper22 > 0.6) And (remper22 <= 0.8) Then
+            If (fillRatio > 0.6) And (fillRatio <= 0.8) Then
                 PictureBox20.BackgroundImage = My.Resources.but5s
             End If
 
-            If (remper22 > 0.8) And (remper22 <= 1) Then
+            If (fillRatio > 0.8) And (fillRatio <= 1) Then
                 PictureBox20.BackgroundImage = My.Resources.but6s
 
             End If
@@ -2395,36 +2395,36 @@ Partial Public Class Form1
             dose = dose / 100
             Label368.Text = dose
             Label368.Update()
-            convperm44 = If(Label368.Text <> 0, Label358.Text / Label368.Text, 0)
-            Label372.Text = convperm44
+            dosesLeft = If(Label368.Text <> 0, Label358.Text / Label368.Text, 0)
+            Label372.Text = dosesLeft
 
-            remper22 = Label358.Text / Label357.Text
+            fillRatio = Label358.Text / Label357.Text
 
-            If (remper22 >= 0) And (remper22 <= 0.03) Then
+            If (fillRatio >= 0) And (fillRatio <= 0.03) Then
                 PictureBox8.BackgroundImage = My.Resources.but0s
             End If
 
-            If (remper22 > 0.03) And (remper22 <= 0.15) Then
+            If (fillRatio > 0.03) And (fillRatio <= 0.15) Then
                 PictureBox8.BackgroundImage = My.Resources.but1s
             End If
 
-            If (remper22 > 0.15) And (remper22 <= 0.3) Then
+            If (fillRatio > 0.15) And (fillRatio <= 0.3) Then
                 PictureBox8.BackgroundImage = My.Resources.but2s
             End If
 
-            If (remper22 > 0.3) And (remper22 <= 0.45) Then
+            If (fillRatio > 0.3) And (fillRatio <= 0.45) Then
                 PictureBox8.BackgroundImage = My.Resources.but3s
             End If
 
-            If (remper22 > 0.45) And (remper22 <= 0.6) Then
+            If (fillRatio > 0.45) And (fillRatio <= 0.6) Then
                 PictureBox8.BackgroundImage = My.Resources.but4s
             End If
 
-            If (remper22 > 0.6) And (remper22 <= 0.8) Then
+            If (fillRatio > 0.6) And (fillRatio <= 0.8) Then
                 PictureBox8.BackgroundImage = My.Resources.but5s
             End If
 
-            If (remper22 > 0.8) And (remper22 <= 1) Then
+            If (fillRatio > 0.8) And (fillRatio <= 1) Then
                 PictureBox8.BackgroundImage = My.Resources.but6s
 
             End If
@@ -2451,35 +2451,35 @@ Partial Public Class Form1
             dose = dose / 100
             Label368.Text = dose
             Label368.Update()
-            convperm44 = If(Label368.Text <> 0, Label358.Text / Label368.Text, 0)
-            Label372.Text = convperm44
+            dosesLeft = If(Label368.Text <> 0, Label358.Text / Label368.Text, 0)
+            Label372.Text = dosesLeft
 
-            remper22 = Label358.Text / Label357.Text
-            If (remper22 >= 0) And (remper22 <= 0.03) Then
+            fillRatio = Label358.Text / Label357.Text
+            If (fillRatio >= 0) And (fillRatio <= 0.03) Then
                 PictureBox8.BackgroundImage = My.Resources.but0s
             End If
 
-            If (remper22 > 0.03) And (remper22 <= 0.15) Then
+            If (fillRatio > 0.03) And (fillRatio <= 0.15) Then
                 PictureBox8.BackgroundImage = My.Resources.but1s
             End If
 
-            If (remper22 > 0.15) And (remper22 <= 0.3) Then
+            If (fillRatio > 0.15) And (fillRatio <= 0.3) Then
                 PictureBox8.BackgroundImage = My.Resources.but2s
             End If
 
-            If (remper22 > 0.3) And (remper22 <= 0.45) Then
+            If (fillRatio > 0.3) And (fillRatio <= 0.45) Then
                 PictureBox8.BackgroundImage = My.Resources.but3s
             End If
 
-            If (remper22 > 0.45) And (remper22 <= 0.6) Then
+            If (fillRatio > 0.45) And (fillRatio <= 0.6) Then
                 PictureBox8.BackgroundImage = My.Resources.but4s
             End If
 
-            If (remper22 > 0.6) And (remper22 <= 0.8) Then
+            If (fillRatio > 0.6) And (fillRatio <= 0.8) Then
                 PictureBox8.BackgroundImage = My.Resources.but5s
             End If
 
-            If (remper22 > 0.8) And (remper22 <= 1) Then
+            If (fillRatio > 0.8) And (fillRatio <= 1) Then
                 PictureBox8.BackgroundImage = My.Resources.but6s
 
             End If
@@ -2502,36 +2502,36 @@ Partial Public Class Form1
             dose = dose / 100
             Label366.Text = dose
             Label366.Update()
-            convperm44 = If(Label366.Text <> 0, Label356.Text / Label366.Text, 0)
-            Label371.Text = convperm44
+            dosesLeft = If(Label366.Text <> 0, Label356.Text / Label366.Text, 0)
+            Label371.Text = dosesLeft
 
-            remper22 = Label356.Text / Label355.Text
+            fillRatio = Label356.Text / Label355.Text
 
-            If (remper22 >= 0) And (remper22 <= 0.03) Then
+            If (fillRatio >= 0) And (fillRatio <= 0.03) Then
                 PictureBox4.BackgroundImage = My.Resources.but0s
             End If
 
-            If (remper22 > 0.03) And (remper22 <= 0.15) Then
+            If (fillRatio > 0.03) And (fillRatio <= 0.15) Then
                 PictureBox4.BackgroundImage = My.Resources.but1s
             End If
 
-            If (remper22 > 0.15) And (remper22 <= 0.3) Then
+            If (fillRatio > 0.15) And (fillRatio <= 0.3) Then
                 PictureBox4.BackgroundImage = My.Resources.but2s
             End If
 
-            If (remper22 > 0.3) And (remper22 <= 0.45) Then
+            If (fillRatio > 0.3) And (fillRatio <= 0.45) Then
                 PictureBox4.BackgroundImage = My.Resources.but3s
             End If
 
-            If (remper22 > 0.45) And (remper22 <= 0.6) Then
+            If (fillRatio > 0.45) And (fillRatio <= 0.6) Then
                 PictureBox4.BackgroundImage = My.Resources.but4s
             End If
 
-            If (remper22 > 0.6) And (remper22 <= 0.8) Then
+            If (fillRatio > 0.6) And (fillRatio <= 0.8) Then
                 PictureBox4.BackgroundImage = My.Resources.but5s
             End If
 
-            If (remper22 > 0.8) And (remper22 <= 1) Then
+            If (fillRatio > 0.8) And (fillRatio <= 1) Then
                 PictureBox4.BackgroundImage = My.Resources.but6s
 
             End If
@@ -2554,35 +2554,35 @@ Partial Public Class Form1
             dose = dose / 100
             Label366.Text = dose
             Label366.Update()
-            convperm44 = If(Label366.Text <> 0, Label356.Text / Label366.Text, 0)
-            Label371.Text = convperm44
+            dosesLeft = If(Label366.Text <> 0, Label356.Text / Label366.Text, 0)
+            Label371.Text = dosesLeft
 
-            remper22 = Label356.Text / Label355.Text
-            If (remper22 >= 0) And (remper22 <= 0.03) Then
+            fillRatio = Label356.Text / Label355.Text
+            If (fillRatio >= 0) And (fillRatio <= 0.03) Then
                 PictureBox4.BackgroundImage = My.Resources.but0s
             End If
 
-            If (remper22 > 0.03) And (remper22 <= 0.15) Then
+            If (fillRatio > 0.03) And (fillRatio <= 0.15) Then
                 PictureBox4.BackgroundImage = My.Resources.but1s
             End If
 
-            If (remper22 > 0.15) And (remper22 <= 0.3) Then
+            If (fillRatio > 0.15) And (fillRatio <= 0.3) Then
                 PictureBox4.BackgroundImage = My.Resources.but2s
             End If
 
-            If (remper22 > 0.3) And (remper22 <= 0.45) Then
+            If (fillRatio > 0.3) And (fillRatio <= 0.45) Then
                 PictureBox4.BackgroundImage = My.Resources.but3s
             End If
 
-            If (remper22 > 0.45) And (remper22 <= 0.6) Then
+            If (fillRatio > 0.45) And (fillRatio <= 0.6) Then
                 PictureBox4.BackgroundImage = My.Resources.but4s
             End If
 
-            If (remper22 > 0.6) And (remper22 <= 0.8) Then
+            If (fillRatio > 0.6) And (fillRatio <= 0.8) Then
                 PictureBox4.BackgroundImage = My.Resources.but5s
             End If
 
-            If (remper22 > 0.8) And (remper22 <= 1) Then
+            If (fillRatio > 0.8) And (fillRatio <= 1) Then
                 PictureBox4.BackgroundImage = My.Resources.but6s
 
             End If
