@@ -8,8 +8,8 @@ Partial Public Class Form1
 
     Private Sub kanal7()
 
-        Dim amount_dose_new_MfE As String
-        Dim amount_new_MFE As Integer
+        Dim amount_dose_new As String
+        Dim amount_new As Integer
         Select Case Me.ComboBox54.SelectedIndex
 
             Case 0 'raz na dobe
@@ -17,19 +17,19 @@ Partial Public Class Form1
                 ' as an Integer, and each division by the dose count is rounded back into that
                 ' Integer. Example: 10 ml over 6 doses gives 1000 / 6 = 166.67, stored as 167,
                 ' shown as 1.67.
-                amount_new_MFE = NumericUpDown56.Value * 100
-                amount_new_MFE = amount_new_MFE / 1
+                amount_new = NumericUpDown56.Value * 100
+                amount_new = amount_new / 1
                 ' Dividing by 100 gives a Double, and turning it into a String uses the current
                 ' culture's decimal separator. Every schedule line below reuses Label385.Text, so
                 ' Label385 must be set before those lines are built.
-                amount_dose_new_MfE = amount_new_MFE / 100
-                Label385.Text = amount_dose_new_MfE
+                amount_dose_new = amount_new / 100
+                Label385.Text = amount_dose_new
                 Label386.Text = DateTimePicker38.Value.ToShortTimeString & " / " & Label385.Text & "ml"
             Case 1 ' raz na 12 godzin
-                amount_new_MFE = NumericUpDown56.Value * 100
-                amount_new_MFE = amount_new_MFE / 2
-                amount_dose_new_MfE = amount_new_MFE / 100
-                Label385.Text = amount_dose_new_MfE
+                amount_new = NumericUpDown56.Value * 100
+                amount_new = amount_new / 2
+                amount_dose_new = amount_new / 100
+                Label385.Text = amount_dose_new
                 ' DateTimePicker5 is only a scratch holder for each dose time, offset from the
                 ' first dose in DateTimePicker38. ToShortTimeString keeps only the clock time, so
                 ' a dose after midnight shows an early-morning time.
@@ -37,10 +37,10 @@ Partial Public Class Form1
                 Dim second_Dose = DateTimePicker5.Value.ToShortTimeString & " / " & Label385.Text & "ml"
                 Label386.Text = DateTimePicker38.Value.ToShortTimeString & " / " & Label385.Text & "ml" & vbCr & second_Dose
             Case 2 ' raz na 6 godzin
-                amount_new_MFE = NumericUpDown56.Value * 100
-                amount_new_MFE = amount_new_MFE / 4
-                amount_dose_new_MfE = amount_new_MFE / 100
-                Label385.Text = amount_dose_new_MfE
+                amount_new = NumericUpDown56.Value * 100
+                amount_new = amount_new / 4
+                amount_dose_new = amount_new / 100
+                Label385.Text = amount_dose_new
                 DateTimePicker5.Value = DateTimePicker38.Value.AddHours(6)
                 Dim second_Dose = DateTimePicker5.Value.ToShortTimeString & " / " & Label385.Text & "ml"
                 DateTimePicker5.Value = DateTimePicker38.Value.AddHours(12)
@@ -49,10 +49,10 @@ Partial Public Class Form1
                 Dim fourth_Dose = DateTimePicker5.Value.ToShortTimeString & " / " & Label385.Text & "ml"
                 Label386.Text = DateTimePicker38.Value.ToShortTimeString & " / " & Label385.Text & "ml" & vbCr & second_Dose & vbCr & third_Dose & vbCr & fourth_Dose
             Case 3 ' raz na 4 godziny
-                amount_new_MFE = NumericUpDown56.Value * 100
-                amount_new_MFE = amount_new_MFE / 6
-                amount_dose_new_MfE = amount_new_MFE / 100
-                Label385.Text = amount_dose_new_MfE
+                amount_new = NumericUpDown56.Value * 100
+                amount_new = amount_new / 6
+                amount_dose_new = amount_new / 100
+                Label385.Text = amount_dose_new
                 DateTimePicker5.Value = DateTimePicker38.Value.AddHours(4)
                 Dim second_Dose = DateTimePicker5.Value.ToShortTimeString & " / " & Label385.Text & "ml"
                 DateTimePicker5.Value = DateTimePicker38.Value.AddHours(8)
@@ -65,10 +65,10 @@ Partial Public Class Form1
                 Dim sixth_Dose = DateTimePicker5.Value.ToShortTimeString & " / " & Label385.Text & "ml"
                 Label386.Text = DateTimePicker38.Value.ToShortTimeString & " / " & Label385.Text & "ml" & vbCr & second_Dose & vbCr & third_Dose & vbCr & fourth_Dose & vbCr & fifth_Dose & vbCr & sixth_Dose
             Case 4 ' raz na 2 godziny
-                amount_new_MFE = NumericUpDown56.Value * 100
-                amount_new_MFE = amount_new_MFE / 12
-                amount_dose_new_MfE = amount_new_MFE / 100
-                Label385.Text = amount_dose_new_MfE
+                amount_new = NumericUpDown56.Value * 100
+                amount_new = amount_new / 12
+                amount_dose_new = amount_new / 100
+                Label385.Text = amount_dose_new
                 DateTimePicker5.Value = DateTimePicker38.Value.AddHours(2)
                 Dim snd = DateTimePicker5.Value.ToShortTimeString & " / " & Label385.Text & "ml"
                 DateTimePicker5.Value = DateTimePicker38.Value.AddHours(4)
@@ -93,20 +93,20 @@ Partial Public Class Form1
                 Dim twelfth = DateTimePicker5.Value.ToShortTimeString & " / " & Label385.Text & "ml"
                 Label386.Text = DateTimePicker38.Value.ToShortTimeString & " / " & Label385.Text & "ml" & vbCr & snd & vbCr & third & vbCr & fourth & vbCr & fifth & vbCr & sixth & vbCr & seventh & vbCr & eighth & vbCr & ninth & vbCr & tenth & vbCr & eleventh & vbCr & twelfth
             Case 5 ' ciagla dawka
-                amount_new_MFE = NumericUpDown56.Value * 100
-                amount_new_MFE = amount_new_MFE / 24
-                amount_dose_new_MfE = amount_new_MFE / 100
-                Label385.Text = amount_dose_new_MfE
+                amount_new = NumericUpDown56.Value * 100
+                amount_new = amount_new / 24
+                amount_dose_new = amount_new / 100
+                Label385.Text = amount_dose_new
                 ' The daily total is split into 24 equal parts, one per hour, so only the first
                 ' time is listed.
                 Label386.Text = ("First dose:" & vbCr & DateTimePicker38.Value.ToShortTimeString & vbCr & "+ every hour" & vbCr & Label385.Text & "ml")
             Case 6 ' 1 h 
-                amount_new_MFE = NumericUpDown56.Value * 100
+                amount_new = NumericUpDown56.Value * 100
                 ' The total is split into 5 doses one hour apart, and all of them fall within four
                 ' hours of the first.
-                amount_new_MFE = amount_new_MFE / 5
-                amount_dose_new_MfE = amount_new_MFE / 100
-                Label385.Text = amount_dose_new_MfE
+                amount_new = amount_new / 5
+                amount_dose_new = amount_new / 100
+                Label385.Text = amount_dose_new
                 DateTimePicker5.Value = DateTimePicker38.Value.AddHours(1)
                 Dim snd = DateTimePicker5.Value.ToShortTimeString & " / " & Label385.Text & "ml"
                 DateTimePicker5.Value = DateTimePicker38.Value.AddHours(2)
@@ -117,12 +117,12 @@ Partial Public Class Form1
                 Dim fifth = DateTimePicker5.Value.ToShortTimeString & " / " & Label385.Text & "ml"
                 Label386.Text = DateTimePicker38.Value.ToShortTimeString & " / " & Label385.Text & "ml" & vbCr & snd & vbCr & third & vbCr & fourth & vbCr & fifth & vbCr
             Case 7
-                amount_new_MFE = NumericUpDown56.Value * 100
+                amount_new = NumericUpDown56.Value * 100
                 ' The total is split into 11 doses one hour apart, starting at the first dose
                 ' time.
-                amount_new_MFE = amount_new_MFE / 11
-                amount_dose_new_MfE = amount_new_MFE / 100
-                Label385.Text = amount_dose_new_MfE
+                amount_new = amount_new / 11
+                amount_dose_new = amount_new / 100
+                Label385.Text = amount_dose_new
                 DateTimePicker5.Value = DateTimePicker38.Value.AddHours(1)
                 Dim hours_to_half = DateTimePicker5.Value.ToShortTimeString & " / " & Label385.Text & "ml"
                 DateTimePicker5.Value = DateTimePicker38.Value.AddHours(2)
