@@ -40,7 +40,7 @@ Partial Class Form1
         Dim a, ncount2, ncount3 As Integer
         Dim p_old As Integer
 
-        Dim exportFilename As String
+        Dim scheduleRow As String
         Dim akt As Byte
         Dim ttt As Byte
 
@@ -93,16 +93,16 @@ Partial Class Form1
                 ' and the end time at 14 to 18. Channel values are at 22, 28, 34, 40, 46, 52 and
                 ' 58, three characters each and six apart. Red comes from the last four
                 ' characters.
-                exportFilename = ListBox3.Items(akt)
+                scheduleRow = ListBox3.Items(akt)
 
                 ' The time text is run through the picker to get hours and minutes. A time of
                 ' 07:30 gives 60 * 7 + 30 = 450. The picker's Value changes as a side effect, and
                 ' any ValueChanged handler on it runs once per line.
-                DateTimePicker14.Text = Mid(exportFilename, 6, 5)
+                DateTimePicker14.Text = Mid(scheduleRow, 6, 5)
                 count2 = 60 * DateTimePicker14.Value.Hour + DateTimePicker14.Value.Minute
                 If count2 = 0 Then ttt = 40
 
-                DateTimePicker15.Text = Mid(exportFilename, 14, 5)
+                DateTimePicker15.Text = Mid(scheduleRow, 14, 5)
                 count3 = 60 * DateTimePicker15.Value.Hour + DateTimePicker15.Value.Minute
                 ' 1439 is 23:59, the last minute of the day.
                 If count3 = 1439 Then ttt = 40
@@ -117,7 +117,7 @@ Partial Class Form1
                         ' Val reads leading digits and gives 0 for text that does not start with a
                         ' number. Assigning the result to Value throws ArgumentOutOfRangeException
                         ' when it falls outside the control's Minimum and Maximum.
-                        NumericUpDown14.Value = Val(Mid(exportFilename, 22, 3))
+                        NumericUpDown14.Value = Val(Mid(scheduleRow, 22, 3))
                         p = NumericUpDown14.Text
                         ' Each point is placed at the line's end minute (count3), not its start
                         ' minute.
@@ -127,7 +127,7 @@ Partial Class Form1
 
                     If CheckBox20.Checked = True Then 'B-1
 
-                        NumericUpDown15.Value = Val(Mid(exportFilename, 28, 3))
+                        NumericUpDown15.Value = Val(Mid(scheduleRow, 28, 3))
                         m = NumericUpDown15.Value
                         Chart5.Series("blue1").Points.AddXY(count3, m)
 
@@ -135,7 +135,7 @@ Partial Class Form1
 
                     If CheckBox21.Checked = True Then 'B-2
 
-                        NumericUpDown16.Value = Val(Mid(exportFilename, 34, 3))
+                        NumericUpDown16.Value = Val(Mid(scheduleRow, 34, 3))
                         w = NumericUpDown16.Value
                         Chart5.Series("blue2").Points.AddXY(count3, w)
 
@@ -143,7 +143,7 @@ Partial Class Form1
 
                     If CheckBox22.Checked = True Then 'B-3
 
-                        NumericUpDown17.Value = Val(Mid(exportFilename, 40, 3))
+                        NumericUpDown17.Value = Val(Mid(scheduleRow, 40, 3))
                         u = NumericUpDown17.Value
                         Chart5.Series("blue3").Points.AddXY(count3, u)
 
@@ -151,7 +151,7 @@ Partial Class Form1
 
                     If CheckBox23.Checked = True Then 'UV
 
-                        NumericUpDown18.Value = Val(Mid(exportFilename, 46, 3))
+                        NumericUpDown18.Value = Val(Mid(scheduleRow, 46, 3))
                         a = NumericUpDown18.Value
                         Chart5.Series("uv").Points.AddXY(count3, a)
 
@@ -159,7 +159,7 @@ Partial Class Form1
 
                     If CheckBox24.Checked = True Then 'ORANGE
 
-                        NumericUpDown19.Value = Val(Mid(exportFilename, 52, 3))
+                        NumericUpDown19.Value = Val(Mid(scheduleRow, 52, 3))
                         ncount1 = NumericUpDown19.Value
                         Chart5.Series("orange").Points.AddXY(count3, ncount1)
 
@@ -170,7 +170,7 @@ Partial Class Form1
                     ' colour order.
                     If CheckBox26.Checked = True Then 'GREEN
 
-                        NumericUpDown20.Value = Val(Mid(exportFilename, 58, 3))
+                        NumericUpDown20.Value = Val(Mid(scheduleRow, 58, 3))
                         ncount2 = NumericUpDown20.Value
                         Chart5.Series("green").Points.AddXY(count3, ncount2)
 
@@ -182,7 +182,7 @@ Partial Class Form1
                         ' Unlike the other channels, red is not read at a fixed offset. It comes
                         ' from the last four characters, so anything trailing on the line changes
                         ' it.
-                        NumericUpDown21.Value = Val(Microsoft.VisualBasic.Right(exportFilename, 4))
+                        NumericUpDown21.Value = Val(Microsoft.VisualBasic.Right(scheduleRow, 4))
                         ncount3 = NumericUpDown21.Value
                         Chart5.Series("red").Points.AddXY(count3, ncount3)
 
@@ -208,7 +208,7 @@ Partial Class Form1
         Dim a, ncount2, ncount3 As Integer
         Dim p_old As Integer
 
-        Dim exportFilename As String
+        Dim scheduleRow As String
         Dim akt As Byte
         Dim ttt As Byte
 
@@ -246,13 +246,13 @@ Partial Class Form1
             akt = 0
             Do While akt < 40
 
-                exportFilename = ListBox3.Items(akt)
+                scheduleRow = ListBox3.Items(akt)
 
-                DateTimePicker14.Text = Mid(exportFilename, 6, 5)
+                DateTimePicker14.Text = Mid(scheduleRow, 6, 5)
                 count2 = 60 * DateTimePicker14.Value.Hour + DateTimePicker14.Value.Minute
                 If count2 = 0 Then ttt = 40
 
-                DateTimePicker15.Text = Mid(exportFilename, 14, 5)
+                DateTimePicker15.Text = Mid(scheduleRow, 14, 5)
                 count3 = 60 * DateTimePicker15.Value.Hour + DateTimePicker15.Value.Minute
                 If count3 = 1439 Then ttt = 40
 
@@ -260,7 +260,7 @@ Partial Class Form1
 
                     If CheckBox19.Checked = True Then  'WHITE
 
-                        NumericUpDown14.Value = Val(Mid(exportFilename, 22, 3))
+                        NumericUpDown14.Value = Val(Mid(scheduleRow, 22, 3))
                         p = NumericUpDown14.Text
                         Chart5.Series("white").Points.AddXY(count3, p)
 
@@ -268,7 +268,7 @@ Partial Class Form1
 
                     If CheckBox20.Checked = True Then 'B-1
 
-                        NumericUpDown15.Value = Val(Mid(exportFilename, 28, 3))
+                        NumericUpDown15.Value = Val(Mid(scheduleRow, 28, 3))
                         m = NumericUpDown15.Value
                         Chart5.Series("blue1").Points.AddXY(count3, m)
 
@@ -276,7 +276,7 @@ Partial Class Form1
 
                     If CheckBox21.Checked = True Then 'B-2
 
-                        NumericUpDown16.Value = Val(Mid(exportFilename, 34, 3))
+                        NumericUpDown16.Value = Val(Mid(scheduleRow, 34, 3))
                         w = NumericUpDown16.Value
                         Chart5.Series("blue2").Points.AddXY(count3, w)
 
@@ -284,7 +284,7 @@ Partial Class Form1
 
                     If CheckBox22.Checked = True Then 'B-3
 
-                        NumericUpDown17.Value = Val(Mid(exportFilename, 40, 3))
+                        NumericUpDown17.Value = Val(Mid(scheduleRow, 40, 3))
                         u = NumericUpDown17.Value
                         Chart5.Series("blue3").Points.AddXY(count3, u)
 
@@ -292,7 +292,7 @@ Partial Class Form1
 
                     If CheckBox23.Checked = True Then 'UV
 
-                        NumericUpDown18.Value = Val(Mid(exportFilename, 46, 3))
+                        NumericUpDown18.Value = Val(Mid(scheduleRow, 46, 3))
                         a = NumericUpDown18.Value
                         Chart5.Series("uv").Points.AddXY(count3, a)
 
@@ -300,7 +300,7 @@ Partial Class Form1
 
                     If CheckBox24.Checked = True Then 'ORANGE
 
-                        NumericUpDown19.Value = Val(Mid(exportFilename, 52, 3))
+                        NumericUpDown19.Value = Val(Mid(scheduleRow, 52, 3))
                         ncount1 = NumericUpDown19.Value
                         Chart5.Series("orange").Points.AddXY(count3, ncount1)
 
@@ -309,7 +309,7 @@ Partial Class Form1
 
                     If CheckBox26.Checked = True Then 'GREEN
 
-                        NumericUpDown20.Value = Val(Mid(exportFilename, 58, 3))
+                        NumericUpDown20.Value = Val(Mid(scheduleRow, 58, 3))
                         ncount2 = NumericUpDown20.Value
                         Chart5.Series("green").Points.AddXY(count3, ncount2)
 
@@ -318,7 +318,7 @@ Partial Class Form1
 
                     If CheckBox25.Checked = True Then 'RED
 
-                        NumericUpDown21.Value = Val(Microsoft.VisualBasic.Right(exportFilename, 4))
+                        NumericUpDown21.Value = Val(Microsoft.VisualBasic.Right(scheduleRow, 4))
                         ncount3 = NumericUpDown21.Value
                         Chart5.Series("red").Points.AddXY(count3, ncount3)
 
@@ -344,7 +344,7 @@ Partial Class Form1
         Dim a, ncount2, ncount3 As Integer
         Dim p_old As Integer
 
-        Dim exportFilename As String
+        Dim scheduleRow As String
         Dim akt As Byte
         Dim ttt As Byte
 
@@ -382,13 +382,13 @@ Partial Class Form1
             akt = 0
             Do While akt < 40
 
-                exportFilename = ListBox3.Items(akt)
+                scheduleRow = ListBox3.Items(akt)
 
-                DateTimePicker14.Text = Mid(exportFilename, 6, 5)
+                DateTimePicker14.Text = Mid(scheduleRow, 6, 5)
                 count2 = 60 * DateTimePicker14.Value.Hour + DateTimePicker14.Value.Minute
                 If count2 = 0 Then ttt = 40
 
-                DateTimePicker15.Text = Mid(exportFilename, 14, 5)
+                DateTimePicker15.Text = Mid(scheduleRow, 14, 5)
                 count3 = 60 * DateTimePicker15.Value.Hour + DateTimePicker15.Value.Minute
                 If count3 = 1439 Then ttt = 40
 
@@ -396,7 +396,7 @@ Partial Class Form1
 
                     If CheckBox19.Checked = True Then  'WHITE
 
-                        NumericUpDown14.Value = Val(Mid(exportFilename, 22, 3))
+                        NumericUpDown14.Value = Val(Mid(scheduleRow, 22, 3))
                         p = NumericUpDown14.Text
                         Chart5.Series("white").Points.AddXY(count3, p)
 
@@ -404,7 +404,7 @@ Partial Class Form1
 
                     If CheckBox20.Checked = True Then 'B-1
 
-                        NumericUpDown15.Value = Val(Mid(exportFilename, 28, 3))
+                        NumericUpDown15.Value = Val(Mid(scheduleRow, 28, 3))
                         m = NumericUpDown15.Value
                         Chart5.Series("blue1").Points.AddXY(count3, m)
 
@@ -412,7 +412,7 @@ Partial Class Form1
 
                     If CheckBox21.Checked = True Then 'B-2
 
-                        NumericUpDown16.Value = Val(Mid(exportFilename, 34, 3))
+                        NumericUpDown16.Value = Val(Mid(scheduleRow, 34, 3))
                         w = NumericUpDown16.Value
                         Chart5.Series("blue2").Points.AddXY(count3, w)
 
@@ -420,7 +420,7 @@ Partial Class Form1
 
                     If CheckBox22.Checked = True Then 'B-3
 
-                        NumericUpDown17.Value = Val(Mid(exportFilename, 40, 3))
+                        NumericUpDown17.Value = Val(Mid(scheduleRow, 40, 3))
                         u = NumericUpDown17.Value
                         Chart5.Series("blue3").Points.AddXY(count3, u)
 
@@ -428,7 +428,7 @@ Partial Class Form1
 
                     If CheckBox23.Checked = True Then 'UV
 
-                        NumericUpDown18.Value = Val(Mid(exportFilename, 46, 3))
+                        NumericUpDown18.Value = Val(Mid(scheduleRow, 46, 3))
                         a = NumericUpDown18.Value
                         Chart5.Series("uv").Points.AddXY(count3, a)
 
@@ -436,7 +436,7 @@ Partial Class Form1
 
                     If CheckBox24.Checked = True Then 'ORANGE
 
-                        NumericUpDown19.Value = Val(Mid(exportFilename, 52, 3))
+                        NumericUpDown19.Value = Val(Mid(scheduleRow, 52, 3))
                         ncount1 = NumericUpDown19.Value
                         Chart5.Series("orange").Points.AddXY(count3, ncount1)
 
@@ -445,7 +445,7 @@ Partial Class Form1
 
                     If CheckBox26.Checked = True Then 'GREEN
 
-                        NumericUpDown20.Value = Val(Mid(exportFilename, 58, 3))
+                        NumericUpDown20.Value = Val(Mid(scheduleRow, 58, 3))
                         ncount2 = NumericUpDown20.Value
                         Chart5.Series("green").Points.AddXY(count3, ncount2)
 
@@ -454,7 +454,7 @@ Partial Class Form1
 
                     If CheckBox25.Checked = True Then 'RED
 
-                        NumericUpDown21.Value = Val(Microsoft.VisualBasic.Right(exportFilename, 4))
+                        NumericUpDown21.Value = Val(Microsoft.VisualBasic.Right(scheduleRow, 4))
                         ncount3 = NumericUpDown21.Value
                         Chart5.Series("red").Points.AddXY(count3, ncount3)
 
@@ -480,7 +480,7 @@ Partial Class Form1
         Dim a, ncount2, ncount3 As Integer
         Dim p_old As Integer
 
-        Dim exportFilename As String
+        Dim scheduleRow As String
         Dim akt As Byte
         Dim ttt As Byte
 
@@ -518,13 +518,13 @@ Partial Class Form1
             akt = 0
             Do While akt < 40
 
-                exportFilename = ListBox3.Items(akt)
+                scheduleRow = ListBox3.Items(akt)
 
-                DateTimePicker14.Text = Mid(exportFilename, 6, 5)
+                DateTimePicker14.Text = Mid(scheduleRow, 6, 5)
                 count2 = 60 * DateTimePicker14.Value.Hour + DateTimePicker14.Value.Minute
                 If count2 = 0 Then ttt = 40
 
-                DateTimePicker15.Text = Mid(exportFilename, 14, 5)
+                DateTimePicker15.Text = Mid(scheduleRow, 14, 5)
                 count3 = 60 * DateTimePicker15.Value.Hour + DateTimePicker15.Value.Minute
                 If count3 = 1439 Then ttt = 40
 
@@ -532,7 +532,7 @@ Partial Class Form1
 
                     If CheckBox19.Checked = True Then  'WHITE
 
-                        NumericUpDown14.Value = Val(Mid(exportFilename, 22, 3))
+                        NumericUpDown14.Value = Val(Mid(scheduleRow, 22, 3))
                         p = NumericUpDown14.Text
                         Chart5.Series("white").Points.AddXY(count3, p)
 
@@ -540,7 +540,7 @@ Partial Class Form1
 
                     If CheckBox20.Checked = True Then 'B-1
 
-                        NumericUpDown15.Value = Val(Mid(exportFilename, 28, 3))
+                        NumericUpDown15.Value = Val(Mid(scheduleRow, 28, 3))
                         m = NumericUpDown15.Value
                         Chart5.Series("blue1").Points.AddXY(count3, m)
 
@@ -548,7 +548,7 @@ Partial Class Form1
 
                     If CheckBox21.Checked = True Then 'B-2
 
-                        NumericUpDown16.Value = Val(Mid(exportFilename, 34, 3))
+                        NumericUpDown16.Value = Val(Mid(scheduleRow, 34, 3))
                         w = NumericUpDown16.Value
                         Chart5.Series("blue2").Points.AddXY(count3, w)
 
@@ -556,7 +556,7 @@ Partial Class Form1
 
                     If CheckBox22.Checked = True Then 'B-3
 
-                        NumericUpDown17.Value = Val(Mid(exportFilename, 40, 3))
+                        NumericUpDown17.Value = Val(Mid(scheduleRow, 40, 3))
                         u = NumericUpDown17.Value
                         Chart5.Series("blue3").Points.AddXY(count3, u)
 
@@ -564,7 +564,7 @@ Partial Class Form1
 
                     If CheckBox23.Checked = True Then 'UV
 
-                        NumericUpDown18.Value = Val(Mid(exportFilename, 46, 3))
+                        NumericUpDown18.Value = Val(Mid(scheduleRow, 46, 3))
                         a = NumericUpDown18.Value
                         Chart5.Series("uv").Points.AddXY(count3, a)
 
@@ -572,7 +572,7 @@ Partial Class Form1
 
                     If CheckBox24.Checked = True Then 'ORANGE
 
-                        NumericUpDown19.Value = Val(Mid(exportFilename, 52, 3))
+                        NumericUpDown19.Value = Val(Mid(scheduleRow, 52, 3))
                         ncount1 = NumericUpDown19.Value
                         Chart5.Series("orange").Points.AddXY(count3, ncount1)
 
@@ -581,7 +581,7 @@ Partial Class Form1
 
                     If CheckBox26.Checked = True Then 'GREEN
 
-                        NumericUpDown20.Value = Val(Mid(exportFilename, 58, 3))
+                        NumericUpDown20.Value = Val(Mid(scheduleRow, 58, 3))
                         ncount2 = NumericUpDown20.Value
                         Chart5.Series("green").Points.AddXY(count3, ncount2)
 
@@ -590,7 +590,7 @@ Partial Class Form1
 
                     If CheckBox25.Checked = True Then 'RED
 
-                        NumericUpDown21.Value = Val(Microsoft.VisualBasic.Right(exportFilename, 4))
+                        NumericUpDown21.Value = Val(Microsoft.VisualBasic.Right(scheduleRow, 4))
                         ncount3 = NumericUpDown21.Value
                         Chart5.Series("red").Points.AddXY(count3, ncount3)
 
@@ -617,7 +617,7 @@ Partial Class Form1
         Dim a, ncount2, ncount3 As Integer
         Dim p_old As Integer
 
-        Dim exportFilename As String
+        Dim scheduleRow As String
         Dim akt As Byte
         Dim ttt As Byte
 
@@ -655,13 +655,13 @@ Partial Class Form1
             akt = 0
             Do While akt < 40
 
-                exportFilename = ListBox3.Items(akt)
+                scheduleRow = ListBox3.Items(akt)
 
-                DateTimePicker14.Text = Mid(exportFilename, 6, 5)
+                DateTimePicker14.Text = Mid(scheduleRow, 6, 5)
                 count2 = 60 * DateTimePicker14.Value.Hour + DateTimePicker14.Value.Minute
                 If count2 = 0 Then ttt = 40
 
-                DateTimePicker15.Text = Mid(exportFilename, 14, 5)
+                DateTimePicker15.Text = Mid(scheduleRow, 14, 5)
                 count3 = 60 * DateTimePicker15.Value.Hour + DateTimePicker15.Value.Minute
                 If count3 = 1439 Then ttt = 40
 
@@ -669,7 +669,7 @@ Partial Class Form1
 
                     If CheckBox19.Checked = True Then  'WHITE
 
-                        NumericUpDown14.Value = Val(Mid(exportFilename, 22, 3))
+                        NumericUpDown14.Value = Val(Mid(scheduleRow, 22, 3))
                         p = NumericUpDown14.Text
                         Chart5.Series("white").Points.AddXY(count3, p)
 
@@ -677,7 +677,7 @@ Partial Class Form1
 
                     If CheckBox20.Checked = True Then 'B-1
 
-                        NumericUpDown15.Value = Val(Mid(exportFilename, 28, 3))
+                        NumericUpDown15.Value = Val(Mid(scheduleRow, 28, 3))
                         m = NumericUpDown15.Value
                         Chart5.Series("blue1").Points.AddXY(count3, m)
 
@@ -685,7 +685,7 @@ Partial Class Form1
 
                     If CheckBox21.Checked = True Then 'B-2
 
-                        NumericUpDown16.Value = Val(Mid(exportFilename, 34, 3))
+                        NumericUpDown16.Value = Val(Mid(scheduleRow, 34, 3))
                         w = NumericUpDown16.Value
                         Chart5.Series("blue2").Points.AddXY(count3, w)
 
@@ -693,7 +693,7 @@ Partial Class Form1
 
                     If CheckBox22.Checked = True Then 'B-3
 
-                        NumericUpDown17.Value = Val(Mid(exportFilename, 40, 3))
+                        NumericUpDown17.Value = Val(Mid(scheduleRow, 40, 3))
                         u = NumericUpDown17.Value
                         Chart5.Series("blue3").Points.AddXY(count3, u)
 
@@ -701,7 +701,7 @@ Partial Class Form1
 
                     If CheckBox23.Checked = True Then 'UV
 
-                        NumericUpDown18.Value = Val(Mid(exportFilename, 46, 3))
+                        NumericUpDown18.Value = Val(Mid(scheduleRow, 46, 3))
                         a = NumericUpDown18.Value
                         Chart5.Series("uv").Points.AddXY(count3, a)
 
@@ -709,7 +709,7 @@ Partial Class Form1
 
                     If CheckBox24.Checked = True Then 'ORANGE
 
-                        NumericUpDown19.Value = Val(Mid(exportFilename, 52, 3))
+                        NumericUpDown19.Value = Val(Mid(scheduleRow, 52, 3))
                         ncount1 = NumericUpDown19.Value
                         Chart5.Series("orange").Points.AddXY(count3, ncount1)
 
@@ -718,7 +718,7 @@ Partial Class Form1
 
                     If CheckBox26.Checked = True Then 'GREEN
 
-                        NumericUpDown20.Value = Val(Mid(exportFilename, 58, 3))
+                        NumericUpDown20.Value = Val(Mid(scheduleRow, 58, 3))
                         ncount2 = NumericUpDown20.Value
                         Chart5.Series("green").Points.AddXY(count3, ncount2)
 
@@ -727,7 +727,7 @@ Partial Class Form1
 
                     If CheckBox25.Checked = True Then 'RED
 
-                        NumericUpDown21.Value = Val(Microsoft.VisualBasic.Right(exportFilename, 4))
+                        NumericUpDown21.Value = Val(Microsoft.VisualBasic.Right(scheduleRow, 4))
                         ncount3 = NumericUpDown21.Value
                         Chart5.Series("red").Points.AddXY(count3, ncount3)
 
