@@ -84,7 +84,7 @@ Partial Public Class Form1
         Dim I As Long
         write("#2" & Chr(13) & 1660 & Chr(13) & 1 & Chr(13))
         Dim ofd = New OpenFileDialog()
-        Dim Ostream As StreamReader = Nothing
+        Dim Istream As StreamReader = Nothing
         RichTextBox5.Clear()
         ofd.Filter = "DrasaRex Script [*.mbf*]|*.mbf|" & "All Files [*.*]|*.*"
         ofd.CheckFileExists = True
@@ -93,12 +93,12 @@ Partial Public Class Form1
 
         Try
             ofd.OpenFile().Close()
-            Ostream = File.OpenText(ofd.FileName)
-            RichTextBox5.Rtf = Ostream.ReadToEnd
+            Istream = File.OpenText(ofd.FileName)
+            RichTextBox5.Rtf = Istream.ReadToEnd
 
         Catch ex As Exception
         Finally
-            If Ostream IsNot Nothing Then Ostream.Close()
+            If Istream IsNot Nothing Then Istream.Close()
         End Try
         RichTextBox5.Update()
         Dim txt As String
@@ -337,7 +337,7 @@ Partial Public Class Form1
         Dim I As Long
 
         Dim ofd = New OpenFileDialog()
-        Dim Ostream As StreamReader = Nothing
+        Dim Istream As StreamReader = Nothing
         RichTextBox5.Clear()
         ofd.Filter = "Basic Settings File [*.bsf*]|*.bsf|" & "All Files [*.*]|*.*"
         ofd.CheckFileExists = True
@@ -345,12 +345,12 @@ Partial Public Class Form1
         ofd.ShowDialog(Me)
         Try
             ofd.OpenFile().Close()
-            Ostream = File.OpenText(ofd.FileName)
-            RichTextBox5.Rtf = Ostream.ReadToEnd
+            Istream = File.OpenText(ofd.FileName)
+            RichTextBox5.Rtf = Istream.ReadToEnd
 
         Catch ex As Exception
         Finally
-            If Ostream IsNot Nothing Then Ostream.Close()
+            If Istream IsNot Nothing Then Istream.Close()
         End Try
         RichTextBox5.Update()
         Dim txt As String
