@@ -485,7 +485,6 @@ Partial Public Class Form1
             ' forth.
             amount_sec = amount_sec * 100
             escape_vol = NumericUpDown30.Value
-            escape_vol = escape_vol
             amount_sec = amount_sec * escape_vol
 
             ' If no pump is selected, no 512 frame goes out, but the frames after this block are
