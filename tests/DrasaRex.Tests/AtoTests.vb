@@ -1,4 +1,4 @@
-''' <summary>The ATO settings tab: auto top-off save, DC pump and alarm test (issue 9).</summary>
+''' <summary>The ATO settings tab: auto top-off save, DC pump and alarm test.</summary>
 Public Class AtoTests
     Implements IClassFixture(Of Device)
 

@@ -1,4 +1,4 @@
-''' <summary>The light controls on the form: spectrum, PAR scenario, schedule list, clouds (issue 13).</summary>
+''' <summary>The light controls on the form: spectrum, PAR scenario, schedule list, clouds.</summary>
 Public Class LightTests
     ' Puts an entry into the schedule editor: times "HH:mm" and the levels in row order.
     Private Shared Sub Edit(ByVal f As DrasaRex.Form1, ByVal start As String, ByVal [stop] As String, ParamArray levels() As Integer)
@@ -131,7 +131,7 @@ Public Class LightTests
     End Sub
 End Class
 
-''' <summary>The light jobs that talk to the device: start dates and clouds (issue 13).</summary>
+''' <summary>The light jobs that talk to the device: start dates and clouds.</summary>
 Public Class LightDeviceTests
     Implements IClassFixture(Of Device)
 

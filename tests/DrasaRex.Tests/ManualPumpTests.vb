@@ -1,4 +1,4 @@
-''' <summary>The Manual control tab: pump switches, speed lists and calibration (issue 10).</summary>
+''' <summary>The Manual control tab: pump switches, speed lists and calibration.</summary>
 Public Class ManualPumpTests
     Implements IClassFixture(Of Device)
 

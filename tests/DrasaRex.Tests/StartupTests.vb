@@ -1,5 +1,5 @@
 ''' <summary>
-''' Start-up and close (issue 6) and the status strip (issue 14): what FormClosing saves beside the
+''' Start-up and close and the status strip: what FormClosing saves beside the
 ''' program comes back at the next start; connect, read settings and disconnect through the stand-in.
 ''' </summary>
 Public Class StartupTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The support request mail (issue 12), sent to a local SMTP server (Debian's python3-aiosmtpd)
+''' The support request mail, sent to a local SMTP server (Debian's python3-aiosmtpd)
 ''' that an /etc/hosts entry makes the host the code names.
 ''' </summary>
 Public Class SupportMailTests

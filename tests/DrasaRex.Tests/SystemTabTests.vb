@@ -1,5 +1,5 @@
 ''' <summary>
-''' The System tab's doser management (issue 15): memory backup and restore, default settings,
+''' The System tab's doser management: memory backup and restore, default settings,
 ''' firmware upgrade, emergency connect, and the flag read of Button73.
 ''' </summary>
 Public Class SystemTabTests
