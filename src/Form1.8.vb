@@ -57,8 +57,8 @@ Partial Public Class Form1
         Dim ofd = New SaveFileDialog()
         Dim Ostream As StreamWriter
 
-        ' If the dialog is cancelled, FileName is empty, the exception is swallowed by the empty
-        ' Catch, and the form still closes.
+        ' If the dialog is cancelled, FileName is empty, the exception is swallowed, and the form
+        ' still closes. An error in writing a chosen file is shown before the form closes.
         ofd.Filter = "DrasaRex Script [*.mbf*]|*.mbf|" & "All Files [*.*]|*.*"
         ofd.CheckPathExists = True
         ofd.Title = "Save backup file "
@@ -70,6 +70,7 @@ Partial Public Class Form1
             Ostream.Flush()
 
         Catch ex As Exception
+            If ofd.FileName <> "" Then MsgBox(ex.Message, MsgBoxStyle.Critical, ofd.Title)
         End Try
 
 
@@ -328,6 +329,7 @@ Partial Public Class Form1
             Ostream.Flush()
 
         Catch ex As Exception
+            If ofd.FileName <> "" Then MsgBox(ex.Message, MsgBoxStyle.Critical, ofd.Title)
         End Try
         Me.Close()
 
@@ -370,6 +372,8 @@ Partial Public Class Form1
         Next k
 
         ReDim Preserve x(j)
+        ' A cancelled dialog or a file with fewer than 511 values sends nothing.
+        If UBound(x) < 510 Then Exit Sub
         Dim rxx As Integer
         rxx = 0
         VProgressBar1a.Maximum = 510

@@ -151,9 +151,9 @@ Module Doser
     ' The bootloader, as VButton1_Click_1 (src/Form1.5.vb) drives it. It answers the "{" that
     ' started it with one NAK (21), then takes XMODEM blocks: SOH (1), block number (1, 2, ...,
     ' wrapping from 255 to 0), 255 minus the number, 128 data bytes, and their sum modulo 256.
-    ' A good block gets ACK (6); a bad one gets NAK, on which the program gives up, so the
-    ' bootloader ends there too. EOT (4) gets ACK and ends the upload. Bytes before a block (the
-    ' rest of the program's run of "{") are dropped.
+    ' A good block gets ACK (6); a bad one gets NAK, and the program sends it again. EOT (4) gets
+    ' ACK and ends the upload. Bytes before a block (the rest of the program's run of "{") are
+    ' dropped.
     ' The program pads the last block with byte 26, and sends a whole block of 26 when the image
     ' is a multiple of 128 bytes long, so the bytes 26 at the end of the last block are dropped
     ' before the image is written to outFile (when one was named).
@@ -184,7 +184,7 @@ Module Doser
                 If frame(0) <> (block And 255) OrElse frame(1) <> 255 - frame(0) OrElse frame(130) <> (sum And 255) Then
                     Console.WriteLine("firmware: bad block " & block)
                     port.Write(New Byte() {21}, 0, 1)
-                    Return
+                    Continue Do
                 End If
                 lastBlockStart = image.Count
                 For i As Integer = 2 To 129

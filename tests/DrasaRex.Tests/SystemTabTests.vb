@@ -23,6 +23,7 @@ Public Class SystemTabTests
     ' file; the program closes. In the next run the device is changed again and the file restored.
     ' Both the old file's content and the restored text left in the buffer would bring back 7.
     ' The basic settings file (2 to 1022) is exported, which closes the program too, and imported.
+    ' A file with fewer values sends nothing, and an export that can't be written says so.
     <Fact>
     Public Sub BackupSavedOverAnOldFileRestoresItsValues()
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "system-tab-backup.mbf")
@@ -50,7 +51,13 @@ Public Class SystemTabTests
         Dialogs(Sub() f.Button77.PerformClick(), bsf)
         Assert.Equal({"11", "22", "9"}, {Setting(f, 2), Setting(f, 110), Setting(f, 1022)})
         Assert.Contains("successfully imported", f.RTB1.Text)
-        f.Close()
+        Dim shortFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "system-tab-short.bsf")
+        IO.File.WriteAllText(shortFile, "{\rtf1 5,6,}")
+        Dim mark As Integer = Log().Length
+        Dialogs(Sub() f.Button77.PerformClick(), shortFile)
+        Assert.Equal("", Log(mark))
+        Assert.Contains(Dialogs(Sub() f.Button76.PerformClick(), "/sys/kernel/notes"), Function(t) t.Contains("denied"))
+        Assert.True(f.IsDisposed)
     End Sub
 
     <Fact>
@@ -64,7 +71,9 @@ Public Class SystemTabTests
     End Sub
 
     ' 33,000 bytes are 258 blocks, so the block number wraps past 255. The image does not end in
-    ' byte 26, which the stand-in trims as padding.
+    ' byte 26, which the stand-in trims as padding. Then the test answers in the device's place:
+    ' bytes that never include NAK end the upload once the read timeout has passed; a NAK brings
+    ' the same block again, and no answer to the next block ends the upload after the timeouts.
     <Fact>
     Public Sub FirmwareUpgradeUploadsTheImage()
         Dim image(32999) As Byte
@@ -81,7 +90,67 @@ Public Class SystemTabTests
         Dialogs(Sub() f.Button25.PerformClick(), file)
         Assert.Equal(image, IO.File.ReadAllBytes(device.Firmware))
         Assert.EndsWith("Firmware updated" & vbCr, f.RTB1.Text)
+
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        AsDevice(Sub(link)
+                     link.ReadByte()
+                     Do While link.IsOpen AndAlso sw.ElapsedMilliseconds < 25000
+                         link.Write("x")
+                         Threading.Thread.Sleep(50)
+                     Loop
+                 End Sub,
+                 Sub()
+                     Assert.Throws(Of TimeoutException)(Sub() Dialogs(Sub() f.Button25.PerformClick(), file))
+                     Assert.InRange(sw.ElapsedMilliseconds, 0, 20000)
+                 End Sub)
+        IO.File.WriteAllBytes(file, image.Take(200).ToArray())
+        Dim blocks As New List(Of Byte())
+        AsDevice(Sub(link)
+                     Do : Loop Until link.ReadByte() = Asc("{")
+                     link.Write({CByte(21)}, 0, 1)
+                     For Each answer As Byte In {21, 6, 0}
+                         Do : Loop Until link.ReadByte() = 1
+                         Dim frame(130) As Byte
+                         For i As Integer = 0 To 130
+                             frame(i) = CByte(link.ReadByte())
+                         Next
+                         blocks.Add(frame)
+                         If answer > 0 Then link.Write({answer}, 0, 1)
+                     Next
+                 End Sub,
+                 Sub() Assert.Throws(Of TimeoutException)(Sub() Dialogs(Sub() f.Button25.PerformClick(), file)))
+        Assert.Equal(3, blocks.Count)
+        Assert.Equal(blocks(0), blocks(1))
+        Assert.Equal({CByte(1), CByte(2)}, {blocks(0)(0), blocks(2)(0)})
         f.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Pauses the stand-in and runs action while answer plays the device on the stand-in's end of
+    ''' the link, on a thread of its own. What the program sent and answer left unread is dropped,
+    ''' so that the stand-in does not take it as the start of an upload.
+    ''' </summary>
+    Private Shared Sub AsDevice(ByVal answer As Action(Of IO.Ports.SerialPort), ByVal action As Action)
+        Dim doser As String = IO.File.ReadAllText("/tmp/doser.pid").Trim()
+        Process.Start("kill", "-STOP " & doser).WaitForExit()
+        Dim link As New IO.Ports.SerialPort("/tmp/doser", 19200) With {.ReadTimeout = 30000}
+        link.Open()
+        Dim player As New Threading.Thread(Sub()
+                                               Try
+                                                   answer(link)
+                                               Catch ex As Exception
+                                               End Try
+                                           End Sub) With {.IsBackground = True}
+        player.Start()
+        Try
+            action()
+        Finally
+            Threading.Thread.Sleep(500)
+            link.DiscardInBuffer()
+            link.Close()
+            player.Join()
+            Process.Start("kill", "-CONT " & doser).WaitForExit()
+        End Try
     End Sub
 
     ''' <summary>
