@@ -273,9 +273,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub PictureBox1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         write("#1" & vbCr & 530 & vbCr)
-        ' Val returns 0 for empty rx and stops at the first non-numeric character. The Integer
-        ' assignment rounds to whole units: "1234" becomes 123.4, then 123.
-        Dim v5 As Integer = Val(rx)
+        ' Val returns 0 for empty rx and stops at the first non-numeric character. As a String, v5
+        ' keeps the tenth: "1234" becomes "123.4".
+        Dim v5 As String = Val(rx)
         v5 = v5 / 10
         Label186.Text = (v5)
         ' Update repaints the label at once, so each reading shows while the next request is still
@@ -332,7 +332,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub PictureBox2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
         write("#1" & vbCr & 532 & vbCr)
-        Dim v5 As Integer = Val(rx)
+        Dim v5 As String = Val(rx)
         v5 = v5 / 10
         Label192.Text = (v5)
         Label192.Update()
@@ -376,7 +376,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click
         write("#1" & vbCr & 534 & vbCr)
-        Dim v5 As Integer = Val(rx)
+        Dim v5 As String = Val(rx)
         v5 = v5 / 10
         Label193.Text = (v5)
         Label193.Update()

@@ -21,9 +21,8 @@ Partial Public Class Form1
         ' Val(rx) is read straight after each write, so this relies on rx holding the reply to
         ' that request by then. Val of empty or non-numeric text gives 0.
         write("#1" & vbCr & 536 & vbCr)
-        ' Assigning Val's Double to an Int32 rounds, and so does storing the division, with halves
-        ' going to the even number. A reply of "1234" ends up as 123 and "125" as 12.
-        Dim d As Int32 = Val(rx)
+        ' As a String, d keeps the tenths: a reply of "1234" ends up as "123.4".
+        Dim d As String = Val(rx)
         d = (d / 10)
         Label194.Text = d
         ' Update repaints the label now, so the value shows while the next write is still running.
@@ -52,8 +51,7 @@ Partial Public Class Form1
 
         Label137.Text = quotient
 
-        ' This uses Label194, which holds the rounded whole number rather than the tenths. For
-        ' example, Label92 "12.5" over Label194 "50" gives 0.25 and selects but2s.
+        ' For example, Label92 "12.5" over Label194 "50" gives 0.25 and selects but2s.
         Dim fill As String = Label92.Text / Label194.Text
 
         ' The String is converted to a number for each comparison. Only ratios from 0 to 1 change
@@ -89,7 +87,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub PictureBox20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox20.Click
         write("#1" & vbCr & 538 & vbCr)
-        Dim d As Int32 = Val(rx)
+        Dim d As String = Val(rx)
         d = (d / 10)
         Label195.Text = d
         Label195.Update()

@@ -153,9 +153,10 @@ Partial Public Class Form1
             write("#" & "1" & Chr(13) & "1296" & Chr(13))
             t = Val(rx)
             t = t * 10
-            ' Raw 1964 value divided by ten times setting 1296, rounded to a whole number.
-            ' Example: t2 = 125 and a 1296 reply of 5 give 125 / 50 = 2.5, shown as 2.
-            t = t2 / t
+            ' Raw 1964 value divided by ten times setting 1296, rounded to a whole number; 0 when
+            ' setting 1296 is 0. Example: t2 = 125 and a 1296 reply of 5 give 125 / 50 = 2.5, shown
+            ' as 2.
+            t = If(t <> 0, t2 / t, 0)
             Label382.Text = t
 
             If SerialPort1.IsOpen Then
@@ -2743,7 +2744,7 @@ Partial Public Class Form1
             write("#" & "1" & Chr(13) & "1296" & Chr(13))
             t = Val(rx)
             t = t * 10
-            t = t2 / t
+            t = If(t <> 0, t2 / t, 0)
             Label382.Text = t
         End If
     End Sub

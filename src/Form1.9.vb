@@ -501,7 +501,7 @@ EE:
         ' stay on the device.
         On Error GoTo EE
         Dim tmp1 As Integer
-        Dim value_2 As Integer
+        Dim value_2 As String
         Dim value_1, value_3 As String
 
         ' The device takes tenths, so "12.3" is sent as 123. CDbl follows the current culture's
@@ -515,8 +515,7 @@ EE:
         pause(500)
         write("#1" & Chr(13) & 532 & Chr(13))
         value_2 = Val(rx)
-        ' value_2 is an Integer, so a reply of 123 shows as 12. value_1 is a String holding the
-        ' Double result, so 123 shows as 12.3.
+        ' value_2 and value_1 are Strings holding the Double result, so 123 shows as 12.3.
         value_2 = value_2 / 10
         Label192.Text = value_2
         Label192.Update()
@@ -585,7 +584,7 @@ EE:
         On Error GoTo EE
         Dim tmp1, f1 As Integer
         Dim rx1 As String
-        Dim value_2 As Integer
+        Dim value_2 As String
         Dim value_1, value_3 As String
 
 

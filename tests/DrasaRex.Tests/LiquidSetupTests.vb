@@ -17,10 +17,17 @@ Public Class LiquidSetupTests
         Click(f.PictureBox1)
         Assert.Equal({"600", "600", "10", "60"}, {f.Label186.Text, f.Label54.Text, f.Label144.Text, f.Label134.Text})
         Assert.Equal(47, f.PictureBox1.BackgroundImage.Height)
-        f.TextBox3.Text = "400"
+        ' Amounts with tenths show a full container too, on channel 3 and channel 2.
+        f.TextBox3.Text = "400.5"
+        f.PictureBox7.BackgroundImage = Nothing
         f.Button27.PerformClick()
-        Assert.Equal({"400", "400", "10", "40"}, {f.Label193.Text, f.Label91.Text, f.Label146.Text, f.Label136.Text})
+        Assert.Equal({"400.5", "400.5", "10", "40"}, {f.Label193.Text, f.Label91.Text, f.Label146.Text, f.Label136.Text})
         Assert.Equal(47, f.PictureBox7.BackgroundImage.Height)
+        f.TextBox2.Text = "12.3"
+        f.PictureBox2.BackgroundImage = Nothing
+        f.Button17.PerformClick()
+        Assert.Equal({"12.3", "12.3"}, {f.Label192.Text, f.Label55.Text})
+        Assert.Equal(47, f.PictureBox2.BackgroundImage.Height)
         Dim mark As Integer = Log().Length
         f.TextBox3.Text = "many"
         Assert.Equal({"Make sure you have entered the correct data!"}, Dialogs(Sub() f.Button27.PerformClick()))
@@ -67,7 +74,10 @@ Public Class LiquidSetupTests
         f.Close()
     End Sub
 
-    ''' <summary>Refresh of the two GroupBox59 labels from settings 1964 (0) and 1296 (1).</summary>
+    ''' <summary>
+    ''' Refresh of the two GroupBox59 labels from settings 1964 (0) and 1296 (1); with 1296 at 0
+    ''' the quotient shows 0.
+    ''' </summary>
     <Fact>
     Public Sub Button217RefreshesFrom1964And1296()
         Dim f As DrasaRex.Form1 = StartForm()
@@ -75,13 +85,18 @@ Public Class LiquidSetupTests
         f.TabControl1.SelectedTab = f.TabPage4
         f.Button217.PerformClick()
         Assert.Equal({"0", "0"}, {f.Label168.Text, f.Label382.Text})
+        Store(f, 1964, 125) : Store(f, 1296, 0)
+        f.Button217.PerformClick()
+        Assert.Equal({"12", "0"}, {f.Label168.Text, f.Label382.Text})
+        Store(f, 1964, 0) : Store(f, 1296, 1)
         f.Close()
     End Sub
 
     ''' <summary>
     ''' "Read settings" draws channel 3's gauge (534, 524, 154) with the same bands: a fill
     ''' of 0.455 is in the band above 0.45. With daily doses of 0 (150 to 158, 1908, 1910), each
-    ''' channel shows 0 doses left as read, and channels 1 to 5 as their gauge's click shows it.
+    ''' channel shows 0 doses left as read, and channels 1 to 5 as their gauge's click shows it;
+    ''' with setting 1296 at 0, Label382 shows 0.
     ''' </summary>
     <Fact>
     Public Sub ReadSettingsGaugeChannel3AboveEdge()
@@ -96,8 +111,11 @@ Public Class LiquidSetupTests
         For Each address As Integer In doses
             Store(f, address, 0)
         Next
+        Store(f, 1296, 0)
         Dialogs(Sub() f.Button113.PerformClick())
         Assert.Equal({"0", "0", "0", "0", "0", "0", "0"}, From l In dosesLeft.Concat({f.Label372, f.Label371}) Select l.Text)
+        Assert.Equal("0", f.Label382.Text)
+        Store(f, 1296, 1)
         Array.ForEach(dosesLeft, Sub(l) l.Text = "")
         For Each gauge As Control In {f.PictureBox1, f.PictureBox2, f.PictureBox7, f.PictureBox19, f.PictureBox20}
             Click(gauge)
