@@ -479,7 +479,7 @@ Partial Public Class Form1
         Ra_1 = La_1.GetString("Language", "Resetlowtemp", "no data")
         Button44.Text = Ra_1
         Ra_1 = La_1.GetString("Language", "Temperaturealarm", "no data")
-        Button44.Text = Ra_1
+        Label269.Text = Ra_1
         Ra_1 = La_1.GetString("Language", "Lowtemp", "no data")
         Label88.Text = Ra_1
         Ra_1 = La_1.GetString("Language", "Hightemp", "no data")

@@ -631,7 +631,7 @@ Partial Public Class Form1
         Button44.Text = readedValue
 
         readedValue = PolishFile.GetString("Language", "Temperaturealarm", "no data")
-        Button44.Text = readedValue
+        Label269.Text = readedValue
 
         readedValue = PolishFile.GetString("Language", "Lowtemp", "no data")
         Label88.Text = readedValue

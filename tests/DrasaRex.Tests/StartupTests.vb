@@ -58,11 +58,11 @@ Public Class StartupTests
     End Sub
 
     ' polish() and french() keep each pump and language at its index; the lists hold 7 pumps, 5
-    ' translated, and the language list English, Polish and French.
+    ' translated, and the language list English, Polish and French. Button44 keeps its own caption.
     <Theory>
-    <InlineData(1, "Połącz", "Polski", "Pompa ", "Angielski Polski Français")>
-    <InlineData(2, "Connecter", "Français", "Pompe ", "Anglais Polonais Français")>
-    Public Sub ChosenLanguageShowsAtTheNextStart(ByVal language As Integer, ByVal connect As String, ByVal name As String, ByVal pump As String, ByVal languages As String)
+    <InlineData(1, "Połącz", "Polski", "Pompa ", "Angielski Polski Français", "Kasuj temp. min.")>
+    <InlineData(2, "Connecter", "Français", "Pompe ", "Anglais Polonais Français", "Réinit. temp. min")>
+    Public Sub ChosenLanguageShowsAtTheNextStart(ByVal language As Integer, ByVal connect As String, ByVal name As String, ByVal pump As String, ByVal languages As String, ByVal resetLow As String)
         Dim f As DrasaRex.Form1 = StartForm()
         Dim sixth As Object = f.ComboBox42.Items(5)
         f.ComboBox44.SelectedIndex = language
@@ -70,6 +70,7 @@ Public Class StartupTests
 
         f = StartForm()
         Assert.Equal(connect, f.Button2.Text)
+        Assert.Equal(resetLow, f.Button44.Text)
         Assert.Equal(name, f.ComboBox44.SelectedItem)
         Assert.Equal(languages, String.Join(" ", f.ComboBox44.Items.Cast(Of String)()))
         For Each list As ComboBox In {f.ComboBox42, f.ComboBox40, f.ComboBox39, f.ComboBox13}
